@@ -1,0 +1,53 @@
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label581 As System.Windows.Forms.Label
+    Friend WithEvents Label583 As System.Windows.Forms.Label
+    Friend WithEvents Label584 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0861 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0860 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0858 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0881 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label280 As System.Windows.Forms.Label
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0864 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0863 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0862 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_gm0880 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0856 As System.Windows.Forms.TextBox
+    Friend WithEvents Label285 As System.Windows.Forms.Label
+    Friend WithEvents Label282 As System.Windows.Forms.Label
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents Panel50 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0857 As System.Windows.Forms.TextBox
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents Label289 As System.Windows.Forms.Label
+    Friend WithEvents Label576 As System.Windows.Forms.Label
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Opt_gm0813 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0814 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0819 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label636 As System.Windows.Forms.Label
+    Friend WithEvents Label637 As System.Windows.Forms.Label
+    Friend WithEvents Label638 As System.Windows.Forms.Label
+    Friend WithEvents Label639 As System.Windows.Forms.Label
+    Friend WithEvents Label640 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0812 As System.Windows.Forms.TextBox
+    Friend WithEvents Label641 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0811 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0810 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0815 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0817 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0816 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0817 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox46 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0812 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0810 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0811 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0818 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label678 As System.Windows.Forms.Label
+End Class

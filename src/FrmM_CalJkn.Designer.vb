@@ -1,0 +1,55 @@
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C008 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P080 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0808 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0807 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0802 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox48 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0806 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0805 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0814 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0803 As System.Windows.Forms.TextBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox65 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0804 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0806 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0805 As System.Windows.Forms.TextBox
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label705 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox63 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofCalJoken As VELRAVIA.AEC_GRID
+    Friend WithEvents GroupBox50 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel191 As System.Windows.Forms.Panel
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Chk_gm0810 As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_gm0807 As System.Windows.Forms.TextBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0808 As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0800 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0810 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0803 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0815 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label625 As System.Windows.Forms.Label
+    Friend WithEvents Label626 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0802 As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0801 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0800 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0804 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0802 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0801 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0800 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox45 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents F_ToolStripMenuItem00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_New As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Open As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_SaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_Print As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_RecentFile00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_End As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input000 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input011 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input001 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input002 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input003 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input006 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input004 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input005 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input008 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input009 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input010 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input007 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RunCal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RunDsp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_HelpM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_HelpN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_HelpV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_RevRec As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Update As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_NewVer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+End Class

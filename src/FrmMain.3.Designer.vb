@@ -1,0 +1,50 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tool_Bt00 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt01 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt02 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt03 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt06 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt04 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt05 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt08 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt09 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt07 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tab_P000 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0000 As System.Windows.Forms.Button
+    Friend WithEvents Tab_C000 As System.Windows.Forms.TabControl
+    Friend WithEvents Gpb_gm0004 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0003 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0002 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0001 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0000 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm0000 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0000 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0001 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0001 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0000 As System.Windows.Forms.RadioButton
+    Friend WithEvents Txt_gm0005 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0004 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0003 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0001 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Tab_C010 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P100 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_C009 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P090 As System.Windows.Forms.TabPage
+    Friend WithEvents Pic_gm0000 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BKS006 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS005 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS004 As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BKS003 As System.Windows.Forms.TextBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BKS002 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS001 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BKS000 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox54 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_BKS001 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_BKS000 As System.Windows.Forms.RadioButton
+    Friend WithEvents Txt_gm0011 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0009 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0002 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0003 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0002 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm0001 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0000 As System.Windows.Forms.Panel
+    Friend WithEvents Gpb_gm0008 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0009 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0012 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0015 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_SAF004 As System.Windows.Forms.TextBox
+    Friend WithEvents F_ToolStripMenuItem04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_APD00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_APD01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Txt_gm0018 As System.Windows.Forms.TextBox
+    Friend WithEvents Label591 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0016 As System.Windows.Forms.TextBox
+End Class

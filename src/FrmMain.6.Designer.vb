@@ -1,0 +1,53 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label592 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0012 As System.Windows.Forms.Panel
+    Friend WithEvents Label611 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0017 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0012 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label628 As System.Windows.Forms.Label
+    Friend WithEvents Label629 As System.Windows.Forms.Label
+    Friend WithEvents Panel192 As System.Windows.Forms.Panel
+    Friend WithEvents MenuItem_User_Page As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label694 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0014 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0010 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label697 As System.Windows.Forms.Label
+    Friend WithEvents Label696 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox56 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox58 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BKS022 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS021 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS023 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS024 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS025 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS026 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox57 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BKS016 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS015 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS017 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS018 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS019 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BKS020 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox61 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+End Class
