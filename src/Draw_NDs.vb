@@ -1,4 +1,3 @@
-Imports VELRAVIA.Include.NORNELOR
 ''' <summary>
 ''' Draws the quay wall section with the wall centred horizontally. Call Draw_Moshiki, then
 ''' Mk_MIN_MAX_X and Mk_MIN_MAX_Y, then MK_Scl_Y before MK_Scl_X, before drawing.
@@ -91,16 +90,16 @@ Public Class Draw_NDs
     '==========================================================
     Public Sub Mk_MIN_MAX_Y()
 
-        If khn.sw_jbk = 0 Then  'ブロック天端高
-            If khn.sw_ytb = 0 Then  '天端高
-                y_max = khn.yt_tnb
+        If NORNELOR.khn.sw_jbk = 0 Then  'ブロック天端高
+            If NORNELOR.khn.sw_ytb = 0 Then  '天端高
+                y_max = NORNELOR.khn.yt_tnb
             Else '天端高(応急 = 0 ,暫定 = 1),水位(通常 = 1 ,災害 = 2)
-                y_max = khn.ti_tnb
+                y_max = NORNELOR.khn.ti_tnb
             End If
         Else
-            y_max = khn.ti_tnb
+            y_max = NORNELOR.khn.ti_tnb
         End If
-        y_min = khn.kgn_ps
+        y_min = NORNELOR.khn.kgn_ps
         Dim w_max As Double
         Dim w_min As Double
         If y_max = 0 And y_min = 0 Then  '天端高と矢板下端が 0 の場合の対策
@@ -184,7 +183,7 @@ Public Class Draw_NDs
             '================================================
             '   控え工有り･無しに関係なく矢板下端側の作図
             '================================================
-            h_level = khn.kgn_ps
+            h_level = NORNELOR.khn.kgn_ps
             h_level2 = h_level
             ' Screen Y counts down from y_max, so higher levels get smaller pixel values. Ys2
             ' keeps the pile-tip row for the wall sides drawn later.
@@ -196,14 +195,14 @@ Public Class Draw_NDs
             '================================================
             '   上部工天端高の作図
             '================================================
-            If khn.sw_jbk = 0 Then  'ブロック天端高
-                If khn.sw_ytb = 0 Then  '天端高
-                    h_level = khn.yt_tnb
+            If NORNELOR.khn.sw_jbk = 0 Then  'ブロック天端高
+                If NORNELOR.khn.sw_ytb = 0 Then  '天端高
+                    h_level = NORNELOR.khn.yt_tnb
                 Else '天端高(応急 = 0 ,暫定 = 1),水位(通常 = 1 ,災害 = 2)
-                    h_level = khn.ti_tnb
+                    h_level = NORNELOR.khn.ti_tnb
                 End If
             Else
-                h_level = khn.ti_tnb
+                h_level = NORNELOR.khn.ti_tnb
             End If
             Ys = Int((y_max - h_level) * y_scl)
             ' Wall centre line. The wall is drawn 40 px thick, from Xs - 20 to Xs + 20.
@@ -212,12 +211,12 @@ Public Class Draw_NDs
             '''  固定寸法 --> 切片の寸法幅設定場所
             ''-----------------------------------
             cntD = 0
-            h_level = khn.kgn_ps
+            h_level = NORNELOR.khn.kgn_ps
             ' Six points, in order: tip at the left edge, seabed at the left edge, seabed at the
             ' wall face, crown at the wall face, crown at the right edge, tip at the right edge.
             DosPoint(cntD).X = zx_min : DosPoint(cntD).Y = Int((y_max - h_level) * y_scl)
             cntD += 1
-            h_level = khn.kt_lvl
+            h_level = NORNELOR.khn.kt_lvl
             DosPoint(cntD).X = zx_min : DosPoint(cntD).Y = Int((y_max - h_level) * y_scl)
             cntD += 1
             DosPoint(cntD).X = Xs - 20 : DosPoint(cntD).Y = Int((y_max - h_level) * y_scl)
@@ -239,14 +238,14 @@ Public Class Draw_NDs
             ' height.
             Pic_bm.DrawLine(Pens.White, Xs - 20, Ys, Xe, Ys)
 
-            If khn.sw_jbk = 0 Then  'ブロック天端高
-                If khn.sw_ytb = 0 Then  '天端高
-                    h_level = khn.yt_tnb
+            If NORNELOR.khn.sw_jbk = 0 Then  'ブロック天端高
+                If NORNELOR.khn.sw_ytb = 0 Then  '天端高
+                    h_level = NORNELOR.khn.yt_tnb
                 Else '天端高(応急 = 0 ,暫定 = 1),水位(通常 = 1 ,災害 = 2)
-                    h_level = khn.ti_tnb
+                    h_level = NORNELOR.khn.ti_tnb
                 End If
             Else
-                h_level = khn.ti_tnb
+                h_level = NORNELOR.khn.ti_tnb
             End If
             ''''-----------------------------------
             '''' 上部工天端高の文字列作成
@@ -263,12 +262,12 @@ Public Class Draw_NDs
 
             ' The base level is labelled only when it differs from the crown, so the two labels
             ' never overlap. This label sits below its line, while the others sit above theirs.
-            If h_level <> khn.tn_tei Then
+            If h_level <> NORNELOR.khn.tn_tei Then
                 ''''-----------------------------------
                 '''' 上部工底面高の文字列作成
                 ''''-----------------------------------
                 Lbl_txt = "上部工底面高"
-                h_level = khn.tn_tei
+                h_level = NORNELOR.khn.tn_tei
                 Ys = Int((y_max - h_level) * y_scl)
                 Pic_bm.DrawLine(Dot_MPen, zx_min, Ys, zx_max, Ys)
                 Pic_bm.DrawString(Lbl_txt, obFnt, Brushes.Lime, zx_min, Ys)
@@ -279,7 +278,7 @@ Public Class Draw_NDs
             '''' 海底面高の文字列作成
             ''''-----------------------------------
             Lbl_txt = "設計海底面高"
-            h_level = khn.kt_lvl
+            h_level = NORNELOR.khn.kt_lvl
             Ys = Int((y_max - h_level) * y_scl)
             Pic_bm.DrawLine(Dot_MPen, zx_min, Ys, zx_max, Ys)
             Pic_bm.DrawString(Lbl_txt, obFnt, Brushes.Lime, zx_min, Ys - obFnt.size * f_scl)
@@ -291,7 +290,7 @@ Public Class Draw_NDs
             '''' 矢板下端高の文字列作成
             ''''-----------------------------------
             Lbl_txt = "矢板下端高"
-            h_level = khn.kgn_ps
+            h_level = NORNELOR.khn.kgn_ps
             Ys = Int((y_max - h_level) * y_scl)
             Pic_bm.DrawLine(Dot_MPen, zx_min, Ys, Xs - 25, Ys)
             Pic_bm.DrawString(Lbl_txt, obFnt, Brushes.Lime, zx_min, Ys - obFnt.size * f_scl)

@@ -161,7 +161,6 @@ Partial Public Class FrmMain
         My.Forms.FrmM_DosJkn.Set_Control_Dos()                           'デフォルト表示パターン差込 cal 1124
         My.Forms.FrmM_NinDos.Set_Control_NDs(Base_BackColor)             '１段控え杭データタブ
         My.Forms.FrmM_OthGyk.Set_Control_Gyk()                           'その他工種
-        My.Forms.FrmM_WavSgn.Set_Control_Wav()                           'スパンwav
         My.Forms.FrmM_MskDat.Set_Control_Msk()
         My.Forms.FrmM_CalJkn.Set_Control_Cal(OS_Check.SW_OS, Color.SkyBlue)           '検算(背景色スカイブルー) Os:20160420 cal_170706
         Set_Control_Gnk()                                       '現場設置費  cal_161007

@@ -88,22 +88,22 @@ Module MSK_Java
                 ' the section width. With x_min=-20 and x_max=30 that is X=-10000, inside the far
                 ' plane of 100000. Y and Z are the centres of the y and x ranges.
                 buf = "  controls.object.position.set(" &
-                      usTOOL.XCLS.StrTool.ValToStr(
-                        -(Math.Abs(Draw_Dan.x_max) + Math.Abs(Draw_Dan.x_min)) * 200, "##0.000", 11) & " ," &
-                        usTOOL.XCLS.StrTool.ValToStr(
-                        ((Draw_Dan.y_max + Draw_Dan.y_min) / 2) * 100, "##0.000", 11) & "," &
-                        usTOOL.XCLS.StrTool.ValToStr(
-                        ((Draw_Dan.x_max + Draw_Dan.x_min) / 2) * 100, "##0.000", 11) & ");"
+                      StrTool.ValToStr(
+                        -(Math.Abs(Draw_Dan.get_x_max()) + Math.Abs(Draw_Dan.get_x_min())) * 200, "##0.000", 11) & " ," &
+                        StrTool.ValToStr(
+                        ((Draw_Dan.get_y_max() + Draw_Dan.get_y_min()) / 2) * 100, "##0.000", 11) & "," &
+                        StrTool.ValToStr(
+                        ((Draw_Dan.get_x_max() + Draw_Dan.get_x_min()) / 2) * 100, "##0.000", 11) & ");"
                 sw.WriteLine(buf)
                 ' The target shares the camera's Y and Z, so the view looks straight along the
                 ' wall's length.
                 buf = "  controls.target=new THREE.Vector3(" &
-                     usTOOL.XCLS.StrTool.ValToStr(
+                     StrTool.ValToStr(
                         0, "##0.000", 11) & " ," &
-                        usTOOL.XCLS.StrTool.ValToStr(
-                        ((Draw_Dan.y_max + Draw_Dan.y_min) / 2) * 100, "##0.000", 11) & "," &
-                        usTOOL.XCLS.StrTool.ValToStr(
-                        ((Draw_Dan.x_max + Draw_Dan.x_min) / 2) * 100, "##0.000", 11) & ");"
+                        StrTool.ValToStr(
+                        ((Draw_Dan.get_y_max() + Draw_Dan.get_y_min()) / 2) * 100, "##0.000", 11) & "," &
+                        StrTool.ValToStr(
+                        ((Draw_Dan.get_x_max() + Draw_Dan.get_x_min()) / 2) * 100, "##0.000", 11) & ");"
                 sw.WriteLine(buf)
                 ' Damping takes effect only while controls.update() runs every frame, which tick()
                 ' does.
@@ -124,15 +124,15 @@ Module MSK_Java
                 ' top at Z=tn_hba*100. Length is yt_tnb minus kgn_ps scaled by 100, so 5 and -10
                 ' give 1500.000.
                 buf = "  var yits=createGroup_yit(2000," &
-                     usTOOL.XCLS.StrTool.ValToStr((NORNELOR.khn.yt_tnb - NORNELOR.khn.kgn_ps) * 100, "##0.000", 11) & "," &
-                     usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.yt_tnb * 100, "##0.000", 11) & "," & "0,ymaterial);"
+                     StrTool.ValToStr((NORNELOR.khn.yt_tnb - NORNELOR.khn.kgn_ps) * 100, "##0.000", 11) & "," &
+                     StrTool.ValToStr(NORNELOR.khn.yt_tnb * 100, "##0.000", 11) & "," & "0,ymaterial);"
                 sw.WriteLine(buf)
                 buf = "  scene.add(yits);"
                 sw.WriteLine(buf)
                 buf = "  yits=createGroup_yit(2000," &
-                      usTOOL.XCLS.StrTool.ValToStr((NORNELOR.khn.yt_tnb - NORNELOR.khn.kgn_ps) * 100, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.yt_tnb * 100, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tn_hba * 100, "##0.000", 11) & ",ymaterial);"
+                      StrTool.ValToStr((NORNELOR.khn.yt_tnb - NORNELOR.khn.kgn_ps) * 100, "##0.000", 11) & "," &
+                      StrTool.ValToStr(NORNELOR.khn.yt_tnb * 100, "##0.000", 11) & "," &
+                      StrTool.ValToStr(NORNELOR.khn.tn_hba * 100, "##0.000", 11) & ",ymaterial);"
                 sw.WriteLine(buf)
                 buf = "  scene.add(yits);"
                 sw.WriteLine(buf)
@@ -145,9 +145,9 @@ Module MSK_Java
                 ' The rod is 100 longer than the wall spacing and starts at -50, so it overruns
                 ' both walls by 50. With tn_hba=10 it spans -50 to 1050.
                 buf = "  var tzs=createGroup_tz(2000," &
-                      usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tn_hba * 100 + 100, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(-50, "##0.000", 11) & ",tmaterial);"
+                      StrTool.ValToStr(NORNELOR.khn.tn_hba * 100 + 100, "##0.000", 11) & "," &
+                      StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
+                      StrTool.ValToStr(-50, "##0.000", 11) & ",tmaterial);"
                 sw.WriteLine(buf)
                 buf = "  scene.add(tzs);"
                 sw.WriteLine(buf)
@@ -157,16 +157,16 @@ Module MSK_Java
                 ' Plates and walers sit at tie level tz_tnb, at -40 or -10 outside the front wall
                 ' and tn_hba*100+30 outside the anchor wall, all within the rod's span.
                 buf = "  var rng=createGroup_rg(2000," &
-                      usTOOL.XCLS.StrTool.ValToStr(10, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(-40, "##0.000", 11) & ",rmaterial);"
+                      StrTool.ValToStr(10, "##0.000", 11) & "," &
+                      StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
+                      StrTool.ValToStr(-40, "##0.000", 11) & ",rmaterial);"
                 sw.WriteLine(buf)
                 buf = "  scene.add(rng);"
                 sw.WriteLine(buf)
                 buf = "  rng=createGroup_rg(2000," &
-                      usTOOL.XCLS.StrTool.ValToStr(10, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
-                      usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tn_hba * 100 + 30, "##0.000", 11) & ",rmaterial);"
+                      StrTool.ValToStr(10, "##0.000", 11) & "," &
+                      StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
+                      StrTool.ValToStr(NORNELOR.khn.tn_hba * 100 + 30, "##0.000", 11) & ",rmaterial);"
                 sw.WriteLine(buf)
                 buf = "  scene.add(rng);"
                 sw.WriteLine(buf)
@@ -177,13 +177,13 @@ Module MSK_Java
                 sw.WriteLine(buf)
                 buf = "  var hmaterial=Set_hmterial(false,1.0,true);"
                 sw.WriteLine(buf)
-                buf = "  var hss=createGroup_hs(2000," & usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
-                                                          usTOOL.XCLS.StrTool.ValToStr(-10, "##0.000", 11) & ",hmaterial);"
+                buf = "  var hss=createGroup_hs(2000," & StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
+                                                          StrTool.ValToStr(-10, "##0.000", 11) & ",hmaterial);"
                 sw.WriteLine(buf)
                 buf = "  scene.add(hss);"
                 sw.WriteLine(buf)
-                buf = "  hss=createGroup_hs(2000," & usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
-                                                          usTOOL.XCLS.StrTool.ValToStr(NORNELOR.khn.tn_hba * 100 + 30, "##0.000", 11) & ",hmaterial);"
+                buf = "  hss=createGroup_hs(2000," & StrTool.ValToStr(NORNELOR.khn.tz_tnb * 100, "##0.000", 11) & "," &
+                                                          StrTool.ValToStr(NORNELOR.khn.tn_hba * 100 + 30, "##0.000", 11) & ",hmaterial);"
                 sw.WriteLine(buf)
                 buf = "  scene.add(hss);"
                 sw.WriteLine(buf)
@@ -197,11 +197,11 @@ Module MSK_Java
                     ' (tn_hba+1)*100 equals the tie rod length, and the cap starts at the same
                     ' -50, so it covers the same span. Its height is ti_tnb minus tn_tei.
                     buf = "  var jbk=Set_Cube_jbk(2000," &
-                          usTOOL.XCLS.StrTool.ValToStr((NORNELOR.khn.ti_tnb - NORNELOR.khn.tn_tei) * 100, "##0.000", 11) & "," &
-                          usTOOL.XCLS.StrTool.ValToStr((NORNELOR.khn.tn_hba + 1) * 100, "##0.000", 11) & "," &
-                          usTOOL.XCLS.StrTool.ValToStr(0.0#, "##0.000", 11) & "," &
-                          usTOOL.XCLS.StrTool.ValToStr((NORNELOR.khn.tn_tei) * 100, "##0.000", 11) & "," &
-                          usTOOL.XCLS.StrTool.ValToStr(-50, "##0.000", 11) & ",0);"
+                          StrTool.ValToStr((NORNELOR.khn.ti_tnb - NORNELOR.khn.tn_tei) * 100, "##0.000", 11) & "," &
+                          StrTool.ValToStr((NORNELOR.khn.tn_hba + 1) * 100, "##0.000", 11) & "," &
+                          StrTool.ValToStr(0.0#, "##0.000", 11) & "," &
+                          StrTool.ValToStr((NORNELOR.khn.tn_tei) * 100, "##0.000", 11) & "," &
+                          StrTool.ValToStr(-50, "##0.000", 11) & ",0);"
                     sw.WriteLine(buf)
                     buf = "  scene.add(jbk);"
                     sw.WriteLine(buf)
@@ -233,27 +233,27 @@ Module MSK_Java
                 For icbn = 0 To 2
 
 
-                    For i = 0 To Dos.Ds(icbn).count - 1
+                    For i = 0 To NORNELOR.Dos.Ds(icbn).count - 1
 
 
-                        D_lv = Dos.Ds(icbn).lv(i)
+                        D_lv = NORNELOR.Dos.Ds(icbn).lv(i)
 
                         ' The deepest layer of each zone runs down to kgn_ps, the same level that
                         ' sets the pile length.
-                        If i = Dos.Ds(icbn).count - 1 Then
+                        If i = NORNELOR.Dos.Ds(icbn).count - 1 Then
                             D_lvl = NORNELOR.khn.kgn_ps
                         Else
-                            D_lvl = Dos.Ds(icbn).lv(i + 1)
+                            D_lvl = NORNELOR.Dos.Ds(icbn).lv(i + 1)
                         End If
 
                         ' Zone 0 spans x_min to 0, zone 1 the gap between the walls at 0 and
                         ' tn_hba, and zone 2 tn_hba to x_max.
                         If icbn = 0 Then
-                            D_Xmin = Draw_Dan.x_min
+                            D_Xmin = Draw_Dan.get_x_min()
                             D_Xmax = 0.0#
                         ElseIf icbn = 2 Then
                             D_Xmin = NORNELOR.khn.tn_hba
-                            D_Xmax = Draw_Dan.x_max
+                            D_Xmax = Draw_Dan.get_x_max()
                         Else
                             D_Xmin = 0
                             D_Xmax = NORNELOR.khn.tn_hba
@@ -273,24 +273,24 @@ Module MSK_Java
                                 ' each object is added to the scene before its name is reused, so
                                 ' changing these to let or const would stop the script.
                                 buf = "  var dos_hmn=Set_dos_material(" &
-                                usTOOL.XCLS.StrTool.ValToStr(Dos.Ds(icbn).ccsw(i), "0", 4) & ",1,0,false);"
+                                StrTool.ValToStr(NORNELOR.Dos.Ds(icbn).ccsw(i), "0", 4) & ",1,0,false);"
                                 sw.WriteLine(buf)
                                 ' Four corners at level lv(0), running 0 to 2000 along the wall
                                 ' and D_Xmin to D_Xmax across it, form one flat quad over the
                                 ' whole zone.
                                 buf = "  var plane=Set_PolyPlane4(" &
-                                    usTOOL.XCLS.StrTool.ValToStr(0, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_Xmin * 100, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(0, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_Xmax * 100, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(2000, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_Xmax * 100, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(2000, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
-                                    usTOOL.XCLS.StrTool.ValToStr(D_Xmin * 100, "##0.000", 11) & "," & "dos_hmn);"
+                                    StrTool.ValToStr(0, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_Xmin * 100, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(0, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_Xmax * 100, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(2000, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_Xmax * 100, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(2000, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
+                                    StrTool.ValToStr(D_Xmin * 100, "##0.000", 11) & "," & "dos_hmn);"
                                 sw.WriteLine(buf)
                                 buf = "  scene.add(plane);"
                                 sw.WriteLine(buf)
@@ -300,13 +300,13 @@ Module MSK_Java
                         ' Thickness uses Abs, so it stays positive whichever way two levels are
                         ' ordered: lv(i)=5 and lv(i+1)=2 give 300.000. The index into dos_mtrl is
                         ' ccsw(i), which must fall in 0..49 to reach a prepared material.
-                        buf = "  var dos=Set_Cube(" & usTOOL.XCLS.StrTool.ValToStr(2000, "##0.000", 11) & "," &
-                              usTOOL.XCLS.StrTool.ValToStr(Math.Abs(D_lv - D_lvl) * 100, "##0.000", 11) & "," &
-                              usTOOL.XCLS.StrTool.ValToStr(Math.Abs(D_Xmin - D_Xmax) * 100, "##0.000", 11) & "," &
-                              usTOOL.XCLS.StrTool.ValToStr(0, "##0.000", 11) & "," &
-                              usTOOL.XCLS.StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
-                              usTOOL.XCLS.StrTool.ValToStr(D_Xmin * 100, "##0.000", 11) & ",dos_mtrl[" &
-                              usTOOL.XCLS.StrTool.ValToStr(Dos.Ds(icbn).ccsw(i), "0", 4) & "]);"
+                        buf = "  var dos=Set_Cube(" & StrTool.ValToStr(2000, "##0.000", 11) & "," &
+                              StrTool.ValToStr(Math.Abs(D_lv - D_lvl) * 100, "##0.000", 11) & "," &
+                              StrTool.ValToStr(Math.Abs(D_Xmin - D_Xmax) * 100, "##0.000", 11) & "," &
+                              StrTool.ValToStr(0, "##0.000", 11) & "," &
+                              StrTool.ValToStr(D_lv * 100, "##0.000", 11) & "," &
+                              StrTool.ValToStr(D_Xmin * 100, "##0.000", 11) & ",dos_mtrl[" &
+                              StrTool.ValToStr(NORNELOR.Dos.Ds(icbn).ccsw(i), "0", 4) & "]);"
                         sw.WriteLine(buf)
                         buf = "  scene.add(dos);"
                         sw.WriteLine(buf)
@@ -324,11 +324,11 @@ Module MSK_Java
                 sw.WriteLine(buf)
                 buf = "light.intensity = 0.1; // 光の強さ"
                 sw.WriteLine(buf)
-                buf = "light.position.set(" & usTOOL.XCLS.StrTool.ValToStr(1000, "##0.000", 11) & " ," &
-                       usTOOL.XCLS.StrTool.ValToStr(
+                buf = "light.position.set(" & StrTool.ValToStr(1000, "##0.000", 11) & " ," &
+                       StrTool.ValToStr(
                         ((NORNELOR.khn.yt_tnb + NORNELOR.khn.kt_lvl) / 2) * 100, "##0.000", 11) & "," &
-                       usTOOL.XCLS.StrTool.ValToStr(
-                        (Draw_Dan.x_min * 100) / 2, "##0.000", 11) & ");"
+                       StrTool.ValToStr(
+                        (Draw_Dan.get_x_min() * 100) / 2, "##0.000", 11) & ");"
                 sw.WriteLine(buf)
                 buf = "// シーンに追加"
                 sw.WriteLine(buf)
@@ -342,10 +342,10 @@ Module MSK_Java
                 sw.WriteLine(buf)
                 buf = "light.intensity = 0.4; // 光の強さ"
                 sw.WriteLine(buf)
-                buf = "light.position.set(" & usTOOL.XCLS.StrTool.ValToStr(1000, "##0.000", 11) & " ," &
-                       usTOOL.XCLS.StrTool.ValToStr(
+                buf = "light.position.set(" & StrTool.ValToStr(1000, "##0.000", 11) & " ," &
+                       StrTool.ValToStr(
                         ((NORNELOR.khn.yt_tnb + NORNELOR.khn.kt_lvl) / 2) * 100, "##0.000", 11) & "," &
-                       usTOOL.XCLS.StrTool.ValToStr(
+                       StrTool.ValToStr(
                         (NORNELOR.khn.tn_hba * 100) / 2, "##0.000", 11) & ");"
                 sw.WriteLine(buf)
                 buf = "// シーンに追加"
@@ -358,11 +358,11 @@ Module MSK_Java
                 sw.WriteLine(buf)
                 buf = "light.intensity = 0.1; // 光の強さ"
                 sw.WriteLine(buf)
-                buf = "light.position.set(" & usTOOL.XCLS.StrTool.ValToStr(1000, "##0.000", 11) & " ," &
-                       usTOOL.XCLS.StrTool.ValToStr(
+                buf = "light.position.set(" & StrTool.ValToStr(1000, "##0.000", 11) & " ," &
+                       StrTool.ValToStr(
                         ((NORNELOR.khn.yt_tnb + NORNELOR.khn.kt_lvl) / 2) * 100, "##0.000", 11) & "," &
-                       usTOOL.XCLS.StrTool.ValToStr(
-                        ((Draw_Dan.x_max + NORNELOR.khn.tn_hba) * 100) / 2, "##0.000", 11) & ");"
+                       StrTool.ValToStr(
+                        ((Draw_Dan.get_x_max() + NORNELOR.khn.tn_hba) * 100) / 2, "##0.000", 11) & ");"
                 sw.WriteLine(buf)
                 buf = "// シーンに追加"
                 sw.WriteLine(buf)
@@ -378,11 +378,11 @@ Module MSK_Java
                 sw.WriteLine(buf)
                 buf = "light.intensity = 0.4; // 光の強さ"
                 sw.WriteLine(buf)
-                buf = "light.position.set(" & usTOOL.XCLS.StrTool.ValToStr(-100, "##0.000", 11) & " ," &
-                       usTOOL.XCLS.StrTool.ValToStr(
+                buf = "light.position.set(" & StrTool.ValToStr(-100, "##0.000", 11) & " ," &
+                       StrTool.ValToStr(
                         ((NORNELOR.khn.yt_tnb + NORNELOR.khn.kt_lvl) / 2) * 100, "##0.000", 11) & "," &
-                       usTOOL.XCLS.StrTool.ValToStr(
-                        ((Draw_Dan.x_min * 100) - 100), "##0.000", 11) & ");"
+                       StrTool.ValToStr(
+                        ((Draw_Dan.get_x_min() * 100) - 100), "##0.000", 11) & ");"
                 sw.WriteLine(buf)
                 buf = "// シーンに追加"
                 sw.WriteLine(buf)
@@ -395,11 +395,11 @@ Module MSK_Java
                 sw.WriteLine(buf)
                 buf = "light.intensity = 0.4; // 光の強さ"
                 sw.WriteLine(buf)
-                buf = "light.position.set(" & usTOOL.XCLS.StrTool.ValToStr(2100, "##0.000", 11) & " ," &
-                       usTOOL.XCLS.StrTool.ValToStr(
+                buf = "light.position.set(" & StrTool.ValToStr(2100, "##0.000", 11) & " ," &
+                       StrTool.ValToStr(
                         ((NORNELOR.khn.yt_tnb + NORNELOR.khn.kt_lvl) / 2) * 100, "##0.000", 11) & "," &
-                       usTOOL.XCLS.StrTool.ValToStr(
-                        ((Draw_Dan.x_max * 100) + 100), "##0.000", 11) & ");"
+                       StrTool.ValToStr(
+                        ((Draw_Dan.get_x_max() * 100) + 100), "##0.000", 11) & ");"
                 sw.WriteLine(buf)
                 buf = "// シーンに追加"
                 sw.WriteLine(buf)
