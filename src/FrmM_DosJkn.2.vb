@@ -501,4 +501,7 @@ Partial Public Class FrmM_DosJkn
     End Sub
 
 
+    Private Sub Set_Grid_Doso(ByVal Grid As GARDENIA_GRID, ByVal sw_kind As Integer, ByVal sw_kh As Integer, ByVal Index As Integer)
+    End Sub
+
 End Class

@@ -480,4 +480,7 @@ Partial Class FrmM_FskSgn
     Public GridofFsyk(,) As GARDENIA_GRID
     Public ToolStripStatusLabel1 As ToolStripStatusLabel
 
+    Private Sub Set_Grid_Fsk(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    End Sub
+
 End Class

@@ -219,4 +219,7 @@ Public Class FrmM_JbkSgn
         Call Draw_Gmn.Draw_JBK(Pic_bm, Pic_gm, GridofJbk)               'モデル図描画処理
     End Sub
 
+    Private Sub Set_Grid_Jbk(ByVal Grid As GARDENIA_GRID)
+    End Sub
+
 End Class

@@ -637,4 +637,7 @@ Partial Public Class FrmM_YitSgn
 
     End Sub
 
+    Private Sub Set_Grid_KKYaita(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    End Sub
+
 End Class

@@ -222,4 +222,44 @@ Public Class GARDENIA_GRID
         End Set
     End Property
 
+    Public Sub Set_GridofRowCount_TxtAll(ByVal nCol As Integer)
+    End Sub
+    Public Sub Set_GridofRowCount_ImgAll(ByVal nCol As Integer, ByVal img As Image)
+    End Sub
+    Public WriteOnly Property Img_Val_True(ByVal col As Integer) As Image
+        Set(value As Image)
+        End Set
+    End Property
+    Public WriteOnly Property Img_Val_False(ByVal col As Integer) As Image
+        Set(value As Image)
+        End Set
+    End Property
+    Public WriteOnly Property Img_Enb_False(ByVal col As Integer) As Image
+        Set(value As Image)
+        End Set
+    End Property
+    Public Property ImgValue(ByVal row As Integer, ByVal col As Integer) As Boolean
+        Get
+            Return False
+        End Get
+        Set(value As Boolean)
+        End Set
+    End Property
+    Public Sub GARDENIA_Set_Image(ByVal row As Integer, ByVal col As Integer)
+    End Sub
+    Public Sub Set_GridofCol_ComboBox(ByVal col As Integer, ByVal items As String)
+    End Sub
+    Public Sub Set_KetaMoji(ByVal col As Integer, ByVal fmt As String, ByVal flg As Boolean)
+    End Sub
+    Public Sub Set_CellTVal(ByVal row As Integer, ByVal col As Integer, ByVal text As String)
+    End Sub
+    Public Sub Set_GridofCellEditData()
+    End Sub
+    Public Sub Set_GridofCellEditColor(ByVal a As Integer, ByVal b As Integer)
+    End Sub
+    Public Sub Set_GridofCell_DisabledComboBox(ByVal col As Integer, ByVal row As Integer, ByVal items As BindingSource)
+    End Sub
+    Public Sub Set_DisabledComboBoxEnabled(ByVal row As Integer, ByVal col As Integer, ByVal enabled As Boolean)
+    End Sub
+
 End Class

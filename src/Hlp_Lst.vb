@@ -47,12 +47,6 @@ Module Hlp_Lst
 
 
 
-    <System.Runtime.InteropServices.DllImport("shell32.dll")> _
-    Private Function FindExecutable(ByVal lpFile As String, ByVal _
-        lpDirectory As String, ByVal lpResult As _
-        System.Text.StringBuilder) As Integer
-
-    End Function
     Function FindExecutableFile(ByVal fileName As String) As String
 
 

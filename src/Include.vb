@@ -987,13 +987,11 @@ Module Include
     ''' <summary>
     ''' Returns the desktop window handle, usable as the owner window passed to ShellExecute.
     ''' </summary>
-    Public Declare Function GetDesktopWindow Lib "user32" () As Integer
     ''' <summary>
     ''' The ANSI entry point is used, so the file, parameter and directory strings are marshalled as
     ''' ANSI text. A return value greater than 32 means the operation started; 32 or less is an
     ''' error code.
     ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     Public ZIP_SW As Integer = 0
 
 End Module

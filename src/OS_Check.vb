@@ -19,7 +19,6 @@ Module OS_Check
     ''' RtlGetVersion reports the real OS version whatever compatibility the application manifest
     ''' declares.
     ''' </summary>
-    Public Declare Function RtlGetVersion Lib "ntdll.dll" (ByRef lpVersionInformation As OSVERSIONINFOEX) As Integer
 
     Public SW_OS As Integer
 
