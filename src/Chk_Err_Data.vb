@@ -29,6 +29,8 @@ Module Chk_Err_Data
                         ErMsgMoji = "次の形状寸法が正しく入力されていません" + vbCr + mj(i) + "<" + mj(j)
                         ErMsgTitl = "【基本条件】－条件その１"
                         ErMsgPath = HlpPathM + "#page=" + CStr(pages + 0)
+                        chck = 1
+                        Return chck
                     End If
                     If stj(i) = stj(j) Then
                         ' Pair 0 and 1 may be equal, so the tie point can sit at the pile top. Any
@@ -63,6 +65,8 @@ Module Chk_Err_Data
                             ErMsgMoji = "次の形状寸法が正しく入力されていません" + vbCr + mj(i) + "<" + mj(j)
                             ErMsgTitl = "【基本条件】－条件その１"
                             ErMsgPath = HlpPathM + "#page=" + CStr(pages + 0)
+                            chck = 1
+                            Return chck
 
                         End If
                         If stj(i) = stj(j) Then

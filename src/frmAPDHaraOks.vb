@@ -24,7 +24,7 @@ Public Class frmAPDHaraOks
         '計算データを追加腹起こしデータにコピー
         HOS.count = 0
         Call HOS.Init()
-        For i = 1 To NORNELOR.Hrs.count
+        For i = 0 To NORNELOR.Hrs.count - 1
             If NORNELOR.Hrs.dsw(i) = 1 And NORNELOR.Hrs.no(i) > 0 Then
                 HOS.no(HOS.count) = NORNELOR.Hrs.no(i)
                 HOS.hnm(HOS.count) = NORNELOR.Hrs.hnm(i)
@@ -269,10 +269,10 @@ Public Class frmAPDHaraOks
                     Next nn
                     If nn = NORNELOR.Hrs.count Then
                         L = no
-                        NORNELOR.Hrs.Copy(NORNELOR.Hrs.count, i, HOS)
-                        NORNELOR.Hrs.count += 1
                         HOS.no(i) = L
                         HOS.dsw(i) = 1
+                        NORNELOR.Hrs.Copy(NORNELOR.Hrs.count, i, HOS)
+                        NORNELOR.Hrs.count += 1
                         Exit For
                     End If
                 Next no

@@ -106,8 +106,9 @@ Partial Public Class frmRslt
     End Sub
     Private Sub FrmRslt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' Both case steppers start at the first case, since they share Index.
+        ' Both case steppers start at the first case.
         Index = 0
+        IndexTz = 0
 
         '*****************************************
         '***     腹起し
@@ -551,7 +552,7 @@ Next_ptn:
         Btn_gm13.Click, Btn_gm12.Click, Btn_gm11.Click, Btn_gm10.Click
         Dim btn_no As Integer = Val(Mid(CType(sender, Button).Name, 8, 1))
         '**********
-        Dim wv As Integer = Index
+        Dim wv As Integer = IndexTz
         Select Case btn_no
             Case 0
                 wv = 0
@@ -565,12 +566,12 @@ Next_ptn:
             Case 3
                 wv = Rst.vcnt - 1   '最後へ
         End Select
-        Index = wv
+        IndexTz = wv
 
         '*****************************************
         '***     地震時・津波時状態
         '*****************************************
-        Call Set_Result_Dtz(Index, Lbl_gm01, Lbl_gm_11)
+        Call Set_Result_Dtz(IndexTz, Lbl_gm01, Lbl_gm_11)
 
     End Sub
 

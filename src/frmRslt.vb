@@ -96,6 +96,7 @@ Partial Class frmRslt
     ''' Friend controls above.
     ''' </summary>
     Dim Index As Integer
+    Dim IndexTz As Integer      'タイ材・腹起し側の表示位置
 
     ''' <summary>
     ''' These arrays are Nothing until code fills them, and indexing one earlier throws
