@@ -242,6 +242,7 @@ Public Class FrmM_OthGyk
         Next
 
         For i = 0 To 2
+            If Include.NORNELOR.Gyk.Gk.gcnt(i) <> Include.CDY.Gyk.Gk.gcnt(i) Then Ret = -1
             ' Uses the NORNELOR row counts, so rows past them in CDY are not compared.
             For j = 0 To Include.NORNELOR.Gyk.Gk.gcnt(i) - 1
                 If Include.NORNELOR.Gyk.Gk.gname(i, j) <> Include.CDY.Gyk.Gk.gname(i, j) Then Ret = -1
@@ -418,11 +419,16 @@ Public Class FrmM_OthGyk
 
         Include.NORNELOR.Gyk.Gk.gcnt(Index) = iCount
 
-        ' Rows 0 to iCount-1 are copied by position.
-        For j = 0 To Include.NORNELOR.Gyk.Gk.gcnt(Index) - 1
-            Include.NORNELOR.Gyk.Gk.gname(Index, j) = CStr(Grid.Rows(j).Cells(0).Value)
-            Include.NORNELOR.Gyk.Gk.gh(Index, j) = Val(Grid.Rows(j).Cells(1).Value)
-            Include.NORNELOR.Gyk.Gk.gy(Index, j) = Val(Grid.Rows(j).Cells(2).Value)
+        ' The iCount named rows are copied in order; rows with no name are passed over.
+        i = 0
+        For j = 0 To Grid.RowCount - 1
+            If i = iCount Then Exit For
+            If Grid.Rows(j).Cells(0).Value <> "" Then
+                Include.NORNELOR.Gyk.Gk.gname(Index, i) = CStr(Grid.Rows(j).Cells(0).Value)
+                Include.NORNELOR.Gyk.Gk.gh(Index, i) = Val(Grid.Rows(j).Cells(1).Value)
+                Include.NORNELOR.Gyk.Gk.gy(Index, i) = Val(Grid.Rows(j).Cells(2).Value)
+                i = i + 1
+            End If
         Next
 
     End Sub

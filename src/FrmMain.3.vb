@@ -116,6 +116,8 @@ Partial Public Class FrmMain 'v2.0.32
         If NORNELOR.khn.sw_kzo <> CDY.khn.sw_kzo Then Method = -1
         If NORNELOR.khn.ti_tnb <> CDY.khn.ti_tnb Then Method = -1
         If NORNELOR.khn.tn_tei <> CDY.khn.tn_tei Then Method = -1
+        If NORNELOR.khn.tz_tnb <> CDY.khn.tz_tnb Then Method = -1
+        If NORNELOR.khn.yt_tnb <> CDY.khn.yt_tnb Then Method = -1
         If NORNELOR.khn.tn_hba <> CDY.khn.tn_hba Then Method = -1
         If NORNELOR.khn.kt_lvl <> CDY.khn.kt_lvl Then Method = -1
         If NORNELOR.khn.kt_bet <> CDY.khn.kt_bet Then Method = -1
@@ -129,6 +131,7 @@ Partial Public Class FrmMain 'v2.0.32
             If NORNELOR.khn.rwl(i) <> CDY.khn.rwl(i) Then Method = -1
             If NORNELOR.khn.hwl(i) <> CDY.khn.hwl(i) Then Method = -1
             If NORNELOR.khn.lwl(i) <> CDY.khn.lwl(i) Then Method = -1
+            If NORNELOR.khn.n_choi(i) <> CDY.khn.n_choi(i) Then Method = -1
         Next
         If NORNELOR.khn.rwl_sw <> CDY.khn.rwl_sw Then Method = -1
         If NORNELOR.khn.t_case <> CDY.khn.t_case Then Method = -1

@@ -77,7 +77,7 @@ Module Include_Hroks
                     NHD.ii(NHD.count) = Val(dat(1))
                     NHD.zz(NHD.count) = Val(dat(2))
                     NHD.fg(NHD.count) = CInt(Val(dat(3)))
-                    NHD.no(NHD.count) = CInt(Val(dat(4)))
+                    NHD.no(NHD.count) = CInt(Val(dat(5)))
                     ' dsw = 1 marks a user-added row, which is what the save routine writes back.
                     NHD.dsw(NHD.count) = 1
                     NHD.nam(NHD.count) = ""
