@@ -19,15 +19,15 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
-            Start_Setting()
+            Start_Setting(Global.System.IO.Path.GetDirectoryName(Global.System.Windows.Forms.Application.ExecutablePath))
             Me.MainForm = Global.VELRAVIA.FrmMain
         End Sub
 
         '==========================================================
         ' FrmMain を作る前の準備
         '==========================================================
-        Friend Shared Sub Start_Setting()
-            NORNELOR_PATH = Global.System.IO.Path.GetDirectoryName(Global.System.Windows.Forms.Application.ExecutablePath)
+        Friend Shared Sub Start_Setting(ByVal programPath As String)
+            NORNELOR_PATH = programPath
             NORNELOR_CPATH = Global.System.IO.Path.Combine(NORNELOR_PATH, "WORK") & Global.System.IO.Path.DirectorySeparatorChar
             Global.System.IO.Directory.CreateDirectory(NORNELOR_CPATH)
             Global.System.IO.Directory.SetCurrentDirectory(NORNELOR_PATH)
