@@ -642,6 +642,15 @@ Partial Public Class FrmMain
         Call Chk_Protect_Attest()
         ' A negative SP_MODE after the check skips printing.
         If SP_MODE < 0 Then Exit Sub
+        Call Print_View()
+    End Sub
+
+    '-----------------------------------------------------------------------
+    ' 帳票の表示（使用登録のチェックの後）
+    '-----------------------------------------------------------------------
+    Friend Sub Print_View()
+        Dim p As System.Diagnostics.Process
+
         ' Blocks the UI thread until the viewer exits, polling every 10 ms. The form does not
         ' repaint or take input meanwhile.
         p = System.Diagnostics.Process.Start("VIEWAEC2007.EXE", "/NotEdit /PDTOPEN")
