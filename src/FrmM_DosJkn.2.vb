@@ -88,7 +88,7 @@ Partial Public Class FrmM_DosJkn
         Pnl_gm040(i, j) = Pnl_gm04211
 
 
-        GridofDoso = New GARDENIA_GRID(2) {}
+        GridofDoso = New AEC_GRID(2) {}
         GridofDoso(0) = GridofDoso00
         GridofDoso(1) = GridofDoso01
         GridofDoso(2) = GridofDoso02
@@ -501,7 +501,72 @@ Partial Public Class FrmM_DosJkn
     End Sub
 
 
+    '-----------------------------------------------------------------------
+    ' Sub Set_Grid_Doso（）土層グリッドの設定
+    '   sw_kind : 0=砂質土・粘性土、それ以外=土圧 0 も選べる（陸側）
+    '   sw_kh   : 0 以外で kh値の計算方法・N値・kh・E0 の列（と見出しパネル）を表示
+    '-----------------------------------------------------------------------
     Private Sub Set_Grid_Doso(ByVal Grid As GARDENIA_GRID, ByVal sw_kind As Integer, ByVal sw_kh As Integer, ByVal Index As Integer)
+        Dim i As Integer
+
+        Grid.Set_GridofRowCount_TxtAll(12)
+        '土質
+        If sw_kind = 0 Then
+            Grid.Set_GridofCol_ComboBox(1, "砂質土|粘性土")
+        Else
+            Grid.Set_GridofCol_ComboBox(1, "砂質土|粘性土|土圧 0")
+        End If
+
+        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.DefaultCellStyle.Font = moFnt
+        '列見出しはパネル（幅－1 が列幅）
+        Grid.ColumnHeadersHeight = 5
+
+        For i = 0 To Grid.ColumnCount - 1
+            Grid.Columns(i).Width = 76
+        Next
+        Grid.Columns(1).Width = 62
+        '列7は使わない
+        Grid.Columns(7).Visible = False
+        For i = 8 To 11
+            Grid.Columns(i).Visible = (sw_kh <> 0)
+            Pnl_gm040(Index, i).Visible = (sw_kh <> 0)
+        Next
+
+        Grid.RowCount = 20
+        For i = 0 To Grid.RowCount - 1
+            Grid.Rows(i).Height = 21
+        Next
+        Grid.RowHeadersWidth = 49
+
+        '幅（表示列＋縦スクロールバー）と高さ（10行分）
+        Dim tWidth As Long = Grid.RowHeadersWidth
+        For i = 0 To Grid.ColumnCount - 1
+            If Grid.Columns(i).Visible = True Then
+                tWidth = tWidth + Grid.Columns(i).Width
+            End If
+        Next
+        Grid.BorderStyle = BorderStyle.None
+        Grid.Width = CInt(tWidth) + 18
+        Grid.Height = Grid.ColumnHeadersHeight + Grid.Rows(0).Height * 10
+
+        ' Set_Grid_Doso_Data と同じ書式
+        Grid.Set_KetaMoji(0, "#0.000", True)
+        Grid.Set_KetaMoji(2, "#0.000", True)
+        Grid.Set_KetaMoji(3, "#0.000", True)
+        Grid.Set_KetaMoji(4, "#0.0", True)
+        Grid.Set_KetaMoji(5, "#0.000", True)
+        Grid.Set_KetaMoji(6, "#0.000", True)
+        Grid.Set_KetaMoji(8, "0", True)
+        Grid.Set_KetaMoji(9, "#0.0", True)
+        Grid.Set_KetaMoji(10, "#0.0", True)
+        Grid.Set_KetaMoji(11, "0", True)
+
+        Grid.GARDENIA_LineNoFlag = True
+        Grid.GARDENIA_EnterFlg = True
+        Grid.GARDENIA_LineMenuFlag = True
     End Sub
 
 End Class

@@ -480,7 +480,53 @@ Partial Class FrmM_FskSgn
     Public GridofFsyk(,) As GARDENIA_GRID
     Public ToolStripStatusLabel1 As ToolStripStatusLabel
 
+    '腐食グリッドの設定（Index 0:現況、1:耐用期間）
     Private Sub Set_Grid_Fsk(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+        Dim i As Integer
+
+        Grid.Set_GridofRowCount_TxtAll(6)
+        '防食方法（海側・中詰）
+        Grid.Set_GridofCol_ComboBox(3, "電気防食|防食なし")
+        Grid.Set_GridofCol_ComboBox(4, "電気防食|防食なし")
+
+        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Grid.DefaultCellStyle.Font = moFnt
+        '列見出しはパネル（幅－1 が列幅）
+        Grid.ColumnHeadersVisible = False
+        Grid.RowHeadersWidth = 47
+        For i = 0 To Grid.ColumnCount - 1
+            Grid.Columns(i).Width = 76
+        Next
+        '現況は防食方法なし、中詰の防食方法は出さない
+        Grid.Columns(3).Visible = (Index <> 0)
+        Grid.Columns(4).Visible = False
+
+        Grid.RowCount = 9
+        For i = 0 To Grid.RowCount - 1
+            Grid.Rows(i).Height = 21
+        Next
+
+        '幅（表示列＋縦スクロールバー）と高さ（5行分）
+        Dim tWidth As Long = Grid.RowHeadersWidth
+        For i = 0 To Grid.ColumnCount - 1
+            If Grid.Columns(i).Visible = True Then
+                tWidth = tWidth + Grid.Columns(i).Width
+            End If
+        Next
+        Grid.BorderStyle = BorderStyle.None
+        Grid.Width = CInt(tWidth) + 18
+        Grid.Height = 1 + Grid.Rows(0).Height * 5
+
+        ' Set_Grid_Fsk_Data と同じ書式
+        Grid.Set_KetaMoji(0, "#0.000", True)
+        Grid.Set_KetaMoji(1, "#0.000", True)
+        Grid.Set_KetaMoji(2, "#0.000", True)
+        Grid.Set_KetaMoji(5, "#0", True)
+
+        Grid.GARDENIA_LineNoFlag = True
+        Grid.GARDENIA_EnterFlg = True
+        Grid.GARDENIA_LineMenuFlag = True
     End Sub
 
 End Class

@@ -219,7 +219,40 @@ Public Class FrmM_JbkSgn
         Call Draw_Gmn.Draw_JBK(Pic_bm, Pic_gm, GridofJbk)               'モデル図描画処理
     End Sub
 
+    '''=========================================================================
+    '''<summary>上部工グリッド（構成点座標 X,Y 最大20点）の書式設定 </summary>
+    '''=========================================================================
     Private Sub Set_Grid_Jbk(ByVal Grid As GARDENIA_GRID)
+        Dim i As Integer
+
+        Grid.Set_GridofRowCount_TxtAll(2)
+        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.DefaultCellStyle.Font = moFnt
+        Grid.Columns(0).HeaderCell.Value = "X(m)"
+        Grid.Columns(1).HeaderCell.Value = "Y(m)"
+        Grid.ColumnHeadersHeight = 26
+        Grid.RowHeadersWidth = 49
+        Grid.Columns(0).Width = 81
+        Grid.Columns(1).Width = 81
+
+        Grid.RowCount = 20
+        For i = 0 To Grid.RowCount - 1
+            Grid.Rows(i).Height = 21
+        Next
+
+        '幅（縦スクロールバー込み）と高さ（16行分）
+        Grid.Width = Grid.RowHeadersWidth + Grid.Columns(0).Width + Grid.Columns(1).Width + 18
+        Grid.Height = Grid.ColumnHeadersHeight + Grid.Rows(0).Height * 16
+
+        ' Set_Grid_Jbk_Data と同じ書式
+        Grid.Set_KetaMoji(0, "##0.000", True)
+        Grid.Set_KetaMoji(1, "##0.000", True)
+
+        Grid.GARDENIA_LineNoFlag = True
+        Grid.GARDENIA_EnterFlg = True
+        Grid.GARDENIA_LineMenuFlag = True
     End Sub
 
 End Class

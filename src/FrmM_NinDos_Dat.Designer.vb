@@ -50,7 +50,7 @@ Partial Class FrmM_NinDos_Dat
         Me.Opt_gm051 = New System.Windows.Forms.RadioButton()
         Me.Opt_gm050 = New System.Windows.Forms.RadioButton()
         Me.Pic_gm0500 = New System.Windows.Forms.PictureBox()
-        Me.GridofDList = New VELRAVIA.GARDENIA_GRID()
+        Me.GridofDList = New VELRAVIA.AEC_GRID()
         Me.Panel15.SuspendLayout()
         Me.Pnl_gm05007.SuspendLayout()
         Me.Panel1.SuspendLayout()

@@ -38,7 +38,7 @@ Partial Public Class FrmM_YitSgn
 
         ' Bound 3 gives four entries, 0 to 3, exposed publicly so other code can reach these
         ' grids.
-        GridofKKnY = New GARDENIA_GRID(3) {}
+        GridofKKnY = New AEC_GRID(3) {}
         GridofKKnY(0) = Me.GridofKokanYaita00
         GridofKKnY(1) = Me.GridofKokanYaita01
         GridofKKnY(2) = Me.GridofKokanYaita02

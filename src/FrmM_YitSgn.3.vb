@@ -637,7 +637,93 @@ Partial Public Class FrmM_YitSgn
 
     End Sub
 
+    '鋼管矢板継手グリッドの設定（Index 0:任意入力、1:sns 一覧、2:jfe 一覧）
     Private Sub Set_Grid_KKYaita(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+        Dim i As Integer
+        Dim TxtMsg As String
+
+        Grid.Set_GridofRowCount_TxtAll(7)
+        If Index > 0 Then
+            '外径の一覧と、外径ごとの厚さの一覧（Ktg().Gk の順）
+            Dim Kei As New BindingSource
+            Dim Ats(Include_KokanY.Ktg(Index - 1).Gk.Length - 1) As BindingSource
+            Set_Cmb_Kuikei(Kei, Index - 1)
+            For i = 0 To Ats.Length - 1
+                Ats(i) = New BindingSource
+                Set_Cmb_Atsusa(Ats(i), Include_KokanY.Ktg(Index - 1).Gk(i).Kei, Index - 1)
+            Next
+            If Index = 1 Then
+                Cmb_Data_Kei_sns = Kei
+                Cmb_Data_Ats_sns = Ats
+            Else
+                Cmb_Data_Kei_jfe = Kei
+                Cmb_Data_Ats_jfe = Ats
+            End If
+            TxtMsg = ""
+            For i = 0 To Kei.Count - 1
+                If i > 0 Then TxtMsg &= "|"
+                TxtMsg &= Kei.Item(i)
+            Next
+            Grid.Set_GridofCol_ComboBox(0, TxtMsg)
+            '厚さは行ごとに一覧を入れる（Set_GridofCell_DisabledComboBox）
+            Grid.Set_GridofCol_ComboBox(1, "")
+        End If
+        '継手（Get_Grid_KKYaita_Data と同じ文字。sns は L-100 なし、一覧では有効間隔入力なし）
+        TxtMsg = "二港湾型(L-T型) [L-65×65×8]|二港湾型(L-T型) [L-75×75×9]|"
+        If Index <> 1 Then TxtMsg &= "二港湾型(L-T型) [L-100×75×10]|"
+        TxtMsg &= "パイプ型(P-T型) [φ165.2×t9.0]|パイプ型(P-P型) [φ165.2×t11.0]"
+        If Index = 0 Then TxtMsg = "継手有効間隔入力|" & TxtMsg
+        Grid.Set_GridofCol_ComboBox(2, TxtMsg)
+
+        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.DefaultCellStyle.Font = moFnt
+        '列見出しはパネル Pnl_gm02（幅－1 が列幅）
+        Grid.ColumnHeadersHeight = 60
+        Grid.RowHeadersWidth = 54
+
+        Dim w() As Integer = {67, 67, 286, 73, 108, 108, 108}
+        For i = 0 To Grid.ColumnCount - 1
+            Grid.Columns(i).Width = w(i)
+        Next
+        '継手の有効間隔は任意入力だけ、断面積の見出しは出さない
+        Grid.Columns(3).Visible = (Index = 0)
+        Grid.Columns(6).Visible = False
+
+        Grid.RowCount = 20
+        For i = 0 To Grid.RowCount - 1
+            Grid.Rows(i).Height = 21
+        Next
+
+        '幅（表示列＋縦スクロールバー）と高さ（10行分）
+        Dim tWidth As Long = Grid.RowHeadersWidth
+        For i = 0 To Grid.ColumnCount - 1
+            If Grid.Columns(i).Visible = True Then
+                tWidth = tWidth + Grid.Columns(i).Width
+            End If
+        Next
+        Grid.BorderStyle = BorderStyle.None
+        Grid.Width = CInt(tWidth) + 18
+        Grid.Height = Grid.ColumnHeadersHeight + Grid.Rows(0).Height * 10
+
+        ' Set_Grid_KKYaita_Data と同じ書式
+        If Index = 0 Then
+            Grid.Set_KetaMoji(0, "##0.0", True)
+            Grid.Set_KetaMoji(1, "##0.0", True)
+            Grid.Set_KetaMoji(3, "#0.0", True)
+            Grid.Set_KetaMoji(4, "#0", True)
+            Grid.Set_KetaMoji(5, "#0", True)
+            Grid.Set_KetaMoji(6, "#0.0", True)
+        Else
+            Grid.Set_KetaMoji(4, "0.000E+0", True)
+            Grid.Set_KetaMoji(5, "0.000E+0", True)
+            Grid.Set_KetaMoji(6, "###0.0", True)
+        End If
+
+        Grid.GARDENIA_LineNoFlag = True
+        Grid.GARDENIA_EnterFlg = True
+        Grid.GARDENIA_LineMenuFlag = True
     End Sub
 
 End Class
