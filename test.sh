@@ -2,7 +2,7 @@
 # Builds the program, its stand-ins and the tests, then runs every test under Mono and Xvfb.
 set -uo pipefail
 cd "$(dirname "$0")"
-dotnet build tests/VELRAVIA.Tests.vbproj -nologo -v q || exit 1
+dotnet build tests/VELRAVIA.Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/net48/VELRAVIA.Tests.dll -parallel none | tee /tmp/velravia-tests.log
 rc=${PIPESTATUS[0]}

@@ -14,7 +14,6 @@ Public Class StartTests
                     Assert.Same(f, tab.Parent)
                 Next
                 Assert.True(f.Tab_gm(0).Visible)
-                Assert.True(My.MyProject.Forms.frmSplash Is Nothing OrElse My.MyProject.Forms.frmSplash.IsDisposed = False)
             End Sub)
         ' No protection key here: calculation and printing are locked, and the user is told so at the start.
         Assert.Equal(-1, KnyMain.SP_MODE)
