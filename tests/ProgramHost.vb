@@ -14,6 +14,7 @@ Public Module ProgramHost
     ' Called with each modal dialog before it is closed (e.g. to read or click on frmRslt).
     Public OnDialog As Action(Of Form)
     Public ProgramDir As String
+    Public OpenerDir As String
 
     Private ui As Control
     Private ReadOnly ready As New ManualResetEvent(False)
@@ -28,6 +29,12 @@ Public Module ProgramHost
             ready.WaitOne()
             ProgramDir = Path.Combine(Path.GetTempPath(), "velravia-" & Guid.NewGuid().ToString("N"))
             CopyDir(AppDomain.CurrentDomain.BaseDirectory, ProgramDir)
+            ' A program on PATH standing in for the desktop's opener: it writes down what it is asked to open.
+            OpenerDir = Path.Combine(ProgramDir, "opener")
+            Directory.CreateDirectory(OpenerDir)
+            File.WriteAllText(Path.Combine(OpenerDir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Path.Combine(OpenerDir, "opened.txt") & """" & vbLf)
+            Process.Start("chmod", "+x " & Path.Combine(OpenerDir, "xdg-open")).WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", OpenerDir & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
             RunOnUi(Sub()
                         VELRAVIA.My.MyApplication.Start_Setting(ProgramDir)
                         VELRAVIA.My.MyProject.Forms.FrmMain.Show()
@@ -37,6 +44,20 @@ Public Module ProgramHost
         Dim f As VELRAVIA.FrmMain = Nothing
         RunOnUi(Sub() f = VELRAVIA.My.MyProject.Forms.FrmMain)
         Return f
+    End Function
+
+    ' What the desktop's opener was asked to open since the last call (it runs apart, so wait a little).
+    Public Function Opened() As String()
+        Dim log As String = Path.Combine(OpenerDir, "opened.txt")
+        For i As Integer = 1 To 50
+            If File.Exists(log) Then Exit For
+            Thread.Sleep(100)
+        Next
+        If Not File.Exists(log) Then Return New String() {}
+        Thread.Sleep(100)
+        Dim lines() As String = File.ReadAllLines(log)
+        File.Delete(log)
+        Return lines
     End Function
 
     Public Sub RunOnUi(ByVal work As Action)
