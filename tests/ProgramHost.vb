@@ -84,7 +84,7 @@ Public Module ProgramHost
 
     Private Sub CloseDialogs(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If Not f.Modal OrElse Not f.Visible OrElse TypeOf f Is VELRAVIA.ProgressDialog Then Continue For
             Shown.Add(f.GetType().Name & ": " & f.Text & ": " & AllText(f))
             If OnDialog IsNot Nothing Then OnDialog(f)
             If f.IsDisposed OrElse Not f.Visible Then Continue For
