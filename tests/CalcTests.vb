@@ -15,12 +15,17 @@ Public Class CalcTests
     Private Shared Sub Calculate(ByVal f As FrmMain, ByVal seabed As String, Optional ByVal tieLevel As String = "2.000", Optional ByVal lowerLimit As String = "-18.000")
         ProgramHost.RunOnUi(
             Sub()
-                FILE_IO.File_Open_New()
-                f.ToolBt(0).Checked = False
-                f.ToolBt(0).Checked = True
+                f.MenuItem_New.PerformClick()
                 Box(f, "Txt_gm0004").Text = seabed
                 Box(f, "Txt_gm0002").Text = tieLevel
                 Box(f, "Txt_gm0006").Text = lowerLimit
+                ' The sea-side soil starts at the sea bed (土質条件).
+                f.ToolBt(4).Checked = True
+                Dim g As DataGridView = VELRAVIA.My.MyProject.Forms.FrmM_DosJkn.GridofDoso00
+                g.CurrentCell = g(0, 0)
+                g.BeginEdit(True)
+                g.EditingControl.Text = seabed
+                g.EndEdit()
                 ProgramHost.Shown.Clear()
                 ProgramHost.Answers.Enqueue("No")
                 f.Run_Cal()
@@ -32,7 +37,7 @@ Public Class CalcTests
     Public Sub Calculation_results_follow_the_input_and_show_on_the_results_screen()
         Dim f As FrmMain = ProgramHost.Main()
         Calculate(f, "-7.000")
-        Assert.Contains(ProgramHost.Shown, Function(s) s.StartsWith("frmRslt"))
+        Assert.True(ProgramHost.Shown.Any(Function(s) s.StartsWith("frmRslt")), String.Join(" ; ", ProgramHost.Shown))
         Assert.Equal(0, Include.Cal_Flg)
         Dim tie1 As Double = Rst.tsgm(0), pile1 As Double = Rst.ysgm(0, 0)
         Assert.True(tie1 > 0 AndAlso pile1 > 0)
@@ -82,7 +87,7 @@ Public Class CalcTests
         Dim f As FrmMain = ProgramHost.Main()
         ' The earth-pressure range ends above any balance point of the wall.
         Calculate(f, "-7.500", lowerLimit:="-8.000")
-        Assert.NotEqual(0, Include.Cal_Flg)
+        Assert.True(Include.Cal_Flg <> 0, String.Join(" ; ", ProgramHost.Shown))
         Assert.Contains(ProgramHost.Shown, Function(s) s.StartsWith("frmError") AndAlso s.Contains("主働土圧と受働土圧とのつり合い位置がありませんでした"))
         Assert.DoesNotContain(ProgramHost.Shown, Function(s) s.StartsWith("frmRslt"))
     End Sub

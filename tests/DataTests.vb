@@ -15,7 +15,7 @@ Public Class DataTests
         Assert.Equal(3, Include_KokanY.Ktg(0).Gk.Length)
         Assert.Equal(3, Include_KokanY.Ktg(1).Gk.Length)
         Assert.Equal(15.0, Include_NrNq.Nrq.Ph(0))
-        Assert.Equal(40.0, Include_NrNq.Nrq.Ph(Include_NrNq.Nrq.n))
+        Assert.Equal(40.0, Include_NrNq.Nrq.Ph(Include_NrNq.Nrq.n - 1))
     End Sub
 
     <Fact>

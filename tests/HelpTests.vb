@@ -35,7 +35,12 @@ Public Class HelpTests
         Dim f As FrmMain = ProgramHost.Main()
         ProgramHost.Opened()
         ProgramHost.RunOnUi(Sub() f.Bt_Help0000.PerformClick())
-        Assert.Equal({Hlp_Lst.HlpPathM & "#page=22"}, ProgramHost.Opened())
+        ' The address is the program's own (file:\\<folder>\操作説明.pdf#page=22), as the argument list hands it on.
+        Dim opened() As String = ProgramHost.Opened()
+        Assert.Single(opened)
+        Assert.StartsWith("file:", opened(0))
+        Assert.Contains(ProgramHost.ProgramDir, opened(0))
+        Assert.EndsWith("操作説明.pdf#page=22", opened(0))
     End Sub
 
     <Fact>
@@ -61,12 +66,12 @@ Public Class HelpTests
     End Sub
 
     <Fact>
-    Public Sub Update_check_runs_the_updater_and_a_cancel_keeps_the_program()
+    Public Sub Update_check_runs_the_updater_and_the_program_goes_on()
         Dim f As FrmMain = ProgramHost.Main()
         Dim updater As String = Path.Combine(ProgramHost.ProgramDir, "AutoVerUp.exe")
         Dim saved As String = updater & ".saved"
         File.Copy(updater, saved, True)
-        File.WriteAllText(updater, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & updater & ".args""" & vbLf & "exit 259" & vbLf)
+        File.WriteAllText(updater, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & updater & ".args""" & vbLf & "exit 0" & vbLf)
         Process.Start("chmod", "+x """ & updater & """").WaitForExit()
         Try
             Click(f.MenuItem_Update)

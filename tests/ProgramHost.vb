@@ -14,6 +14,7 @@ Public Module ProgramHost
     ' Called with each modal dialog before it is closed (e.g. to read or click on frmRslt).
     Public OnDialog As Action(Of Form)
     Public ProgramDir As String
+    Public StartShown As String()
     Public OpenerDir As String
 
     Private ui As Control
@@ -32,7 +33,7 @@ Public Module ProgramHost
             ' A program on PATH standing in for the desktop's opener: it writes down what it is asked to open.
             OpenerDir = Path.Combine(ProgramDir, "opener")
             Directory.CreateDirectory(OpenerDir)
-            File.WriteAllText(Path.Combine(OpenerDir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Path.Combine(OpenerDir, "opened.txt") & """" & vbLf)
+            File.WriteAllText(Path.Combine(OpenerDir, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s\n' ""$1"" >> """ & Path.Combine(OpenerDir, "opened.txt") & """" & vbLf)
             Process.Start("chmod", "+x " & Path.Combine(OpenerDir, "xdg-open")).WaitForExit()
             Environment.SetEnvironmentVariable("PATH", OpenerDir & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
             RunOnUi(Sub()
@@ -40,6 +41,7 @@ Public Module ProgramHost
                         VELRAVIA.My.MyProject.Forms.FrmMain.Show()
                         Application.DoEvents()
                     End Sub)
+            StartShown = Shown.ToArray()
         End If
         Dim f As VELRAVIA.FrmMain = Nothing
         RunOnUi(Sub() f = VELRAVIA.My.MyProject.Forms.FrmMain)

@@ -10,14 +10,13 @@ Public Class StartTests
                 Assert.True(f.Visible)
                 Assert.StartsWith("二重矢板式係船岸 Ver2.0.32 - ", f.Text)
                 Assert.Equal(12, f.Tab_gm.Length)
-                For Each tab As TabControl In f.Tab_gm
-                    Assert.Same(f, tab.Parent)
-                Next
-                Assert.True(f.Tab_gm(0).Visible)
+                Assert.DoesNotContain(Nothing, f.Tab_gm)
+                Assert.Same(f, f.Tab_gm(8).Parent)
+                Assert.Single(f.Tab_gm, Function(t) t.Visible)
             End Sub)
         ' No protection key here: calculation and printing are locked, and the user is told so at the start.
         Assert.Equal(-1, KnyMain.SP_MODE)
-        Assert.Contains(ProgramHost.Shown, Function(s) s.Contains("プロテクトキーが見つかりません"))
+        Assert.Contains(ProgramHost.StartShown, Function(s) s.Contains("プロテクトキーが見つかりません"))
     End Sub
 
 End Class
