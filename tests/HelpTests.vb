@@ -34,7 +34,10 @@ Public Class HelpTests
     Public Sub Tab_help_button_opens_the_manual_page()
         Dim f As FrmMain = ProgramHost.Main()
         ProgramHost.Opened()
-        ProgramHost.RunOnUi(Sub() f.Bt_Help0000.PerformClick())
+        ProgramHost.RunOnUi(Sub()
+                                f.ToolBt(0).Checked = True
+                                f.Bt_Help0000.PerformClick()
+                            End Sub)
         ' The address is the program's own (file:\\<folder>\操作説明.pdf#page=22), as the argument list hands it on.
         Dim opened() As String = ProgramHost.Opened()
         Assert.Single(opened)
