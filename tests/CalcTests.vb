@@ -7,25 +7,17 @@ Imports VELRAVIA
 ''' </summary>
 Public Class CalcTests
 
-    Private Shared Function Box(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     ' Enters levels on the 基本条件 tab of the New design, as a user would, then runs the calculation.
     Private Shared Sub Calculate(ByVal f As FrmMain, ByVal seabed As String, Optional ByVal tieLevel As String = "2.000", Optional ByVal lowerLimit As String = "-18.000")
         ProgramHost.RunOnUi(
             Sub()
                 f.MenuItem_New.PerformClick()
-                Box(f, "Txt_gm0004").Text = seabed
-                Box(f, "Txt_gm0002").Text = tieLevel
-                Box(f, "Txt_gm0006").Text = lowerLimit
+                ProgramHost.Box(f, "Txt_gm0004").Text = seabed
+                ProgramHost.Box(f, "Txt_gm0002").Text = tieLevel
+                ProgramHost.Box(f, "Txt_gm0006").Text = lowerLimit
                 ' The sea-side soil starts at the sea bed (土質条件).
                 f.ToolBt(4).Checked = True
-                Dim g As DataGridView = VELRAVIA.My.MyProject.Forms.FrmM_DosJkn.GridofDoso00
-                g.CurrentCell = g(0, 0)
-                g.BeginEdit(True)
-                g.EditingControl.Text = seabed
-                g.EndEdit()
+                ProgramHost.Edit(VELRAVIA.My.MyProject.Forms.FrmM_DosJkn.GridofDoso00, 0, 0, seabed)
                 ProgramHost.Shown.Clear()
                 ProgramHost.Answers.Enqueue("No")
                 f.Run_Cal()

@@ -2,10 +2,6 @@ Imports VELRAVIA
 
 Public Class DataTests
 
-    Private Shared Function Box(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     <Fact>
     Public Sub Catalogues_load_at_start_with_what_the_files_hold()
         ProgramHost.Main()
@@ -27,7 +23,7 @@ Public Class DataTests
                 FILE_IO.File_Open_New()
                 Assert.Equal(-7.5, Include.NORNELOR.khn.kt_lvl)
                 Assert.Equal(3.0, Include.NORNELOR.khn.ti_tnb)
-                Assert.Equal("-7.500", Box(f, "Txt_gm0004").Text)
+                Assert.Equal("-7.500", ProgramHost.Box(f, "Txt_gm0004").Text)
                 Assert.EndsWith("無題", f.Text)
             End Sub)
     End Sub

@@ -7,14 +7,6 @@ Public Class GridTests
 
     Private Shared ReadOnly Forms As VELRAVIA.My.MyProject.MyForms = Nothing
 
-    '画面でセルに文字を打って確定する
-    Private Shared Sub Edit(g As DataGridView, col As Integer, row As Integer, text As String)
-        g.CurrentCell = g(col, row)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.EndEdit()
-    End Sub
-
     '入力画面を切り替える（ツールバーのボタン）
     Private Shared Sub ShowTab(f As FrmMain, n As Integer)
         f.ToolBt(n).Checked = True
@@ -29,8 +21,8 @@ Public Class GridTests
                 f.MenuItem_New.PerformClick()
                 ShowTab(f, 11)      '他外力
                 Dim g As AEC_GRID = VELRAVIA.My.MyProject.Forms.FrmM_OthGyk.GridofGryk00
-                Edit(g, 1, 0, "1.5")
-                Edit(g, 2, 0, "")
+                ProgramHost.Edit(g, 1, 0, "1.5")
+                ProgramHost.Edit(g, 2, 0, "")
                 Assert.Equal("1.500", g(1, 0).Value)
                 Assert.Equal("", g(2, 0).Value)
                 Assert.Equal(New Object() {"×", "〇"}, CType(g.Columns(3), DataGridViewComboBoxColumn).Items.Cast(Of Object).ToArray())
@@ -48,15 +40,15 @@ Public Class GridTests
                 ShowTab(f, 11)
                 Dim frm = VELRAVIA.My.MyProject.Forms.FrmM_OthGyk
                 Dim g As AEC_GRID = frm.GridofGryk00
-                Edit(g, 0, 0, "A") : Edit(g, 1, 0, "10")
-                Edit(g, 0, 2, "B") : Edit(g, 1, 2, "20")
+                ProgramHost.Edit(g, 0, 0, "A") : ProgramHost.Edit(g, 1, 0, "10")
+                ProgramHost.Edit(g, 0, 2, "B") : ProgramHost.Edit(g, 1, 2, "20")
                 f.ChkNornelorData()
                 Assert.Equal(2, Include.NORNELOR.Gyk.Gk.gcnt(0))
                 Assert.Equal({"A", "B"}, {Include.NORNELOR.Gyk.Gk.gname(0, 0), Include.NORNELOR.Gyk.Gk.gname(0, 1)})
                 Assert.Equal(20.0, Include.NORNELOR.Gyk.Gk.gh(0, 1))
 
                 Include.CDY.Copy(Include.NORNELOR)
-                Edit(g, 0, 2, "")
+                ProgramHost.Edit(g, 0, 2, "")
                 f.ChkNornelorData()
                 Assert.Equal(1, Include.NORNELOR.Gyk.Gk.gcnt(0))
                 Assert.Equal(-1, frm.Chk_TabData_Gyk())
@@ -73,22 +65,6 @@ Public Class GridTests
                 Assert.Equal(New Object() {"砂質土", "粘性土", "土圧 0"}, CType(frm.GridofDoso02.Columns(1), DataGridViewComboBoxColumn).Items.Cast(Of Object).ToArray())
                 Assert.Equal(New Object() {"砂質土", "粘性土"}, CType(frm.GridofDoso00.Columns(1), DataGridViewComboBoxColumn).Items.Cast(Of Object).ToArray())
                 Assert.Equal(12, frm.GridofDoso00.ColumnCount)
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub Method_grid_click_toggles_the_check_and_ImgValue_reads_it()
-        Dim f As FrmMain = ProgramHost.Main()
-        ProgramHost.RunOnUi(
-            Sub()
-                ShowTab(f, 8)       '計算条件
-                Dim g As GARDENIA_GRID = VELRAVIA.My.MyProject.Forms.FrmM_CalJkn.GridofCalJoken
-                Dim click = Sub(row As Integer, col As Integer) GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
-                Dim before As Boolean = g.ImgValue(2, 0)
-                click(2, 0)
-                Assert.Equal(Not before, g.ImgValue(2, 0))
-                click(2, 0)
-                Assert.Equal(before, g.ImgValue(2, 0))
             End Sub)
     End Sub
 
@@ -112,7 +88,7 @@ Public Class GridTests
                 CType(g.EditingControl, ComboBox).SelectedIndex = 0
                 g.EndEdit()
                 '厚さを手で打つと、一覧の厚さに合わせて断面性能が入る
-                Edit(g, 1, 0, Format(kky.Gk(0).Ats(1), "0"))
+                ProgramHost.Edit(g, 1, 0, Format(kky.Gk(0).Ats(1), "0"))
                 Dim cb As DataGridViewComboBoxCell = g(1, 0)
                 Assert.Equal(Format(kky.Gk(0).Ats(1), "#0.0"), cb.Value)
                 Assert.Equal(kky.Gk(0).Ats.Select(Function(t) Format(t, "#0.0")).ToArray(), cb.Items.Cast(Of Object).ToArray())

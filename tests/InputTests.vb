@@ -40,7 +40,7 @@ Public Class InputTests
         ProgramHost.RunOnUi(Sub()
                                 f.MenuItem_New.PerformClick()
                                 Assert.Equal(0, FILE_IO.FState.Dirty)
-                                f.Controls.Find("Txt_gm0002", True)(0).Text = "1.500"
+                                ProgramHost.Box(f, "Txt_gm0002").Text = "1.500"
                                 f.ChkNornelorData()
                                 Assert.Equal(-1, FILE_IO.FState.Dirty)
                             End Sub)
@@ -61,7 +61,7 @@ Public Class InputTests
                                 drop.Invoke(f, {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
                                 Assert.Equal(-12.25, Include.NORNELOR.khn.kt_lvl)
                                 Assert.EndsWith("drop", f.Text)
-                                Assert.Equal("-12.250", f.Controls.Find("Txt_gm0004", True)(0).Text)
+                                Assert.Equal("-12.250", ProgramHost.Box(f, "Txt_gm0004").Text)
                             End Sub)
     End Sub
 

@@ -62,6 +62,18 @@ Public Module ProgramHost
         Return lines
     End Function
 
+    ' Types text into a grid cell and ends the edit, as a user does.
+    Public Sub Edit(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal text As String)
+        g.CurrentCell = g(col, row)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+    End Sub
+
+    Public Function Box(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
     Public Sub RunOnUi(ByVal work As Action)
         Dim err As Exception = Nothing
         ui.Invoke(New MethodInvoker(Sub()
