@@ -1967,15 +1967,15 @@ Module FILE_IO
     '   パスからファイル名に分割セットする
     '-------------------------------------------------------------------------------
     Public Sub GetFilePath(ByVal Moji As String, ByRef FPath As String, ByRef FName As String)
-        ' Splits at the last backslash. The folder keeps the backslash so a title can be appended
-        ' directly: C:\Data\Pier1.dmz gives FPath C:\Data\ and FName Pier1.dmz. With no backslash
-        ' the loop ends with i = 0, so FPath is empty and FName is the whole string. An empty
-        ' input yields two empty strings.
+        ' Splits at the last backslash or system separator. The folder keeps the separator so a
+        ' title can be appended directly: C:\Data\Pier1.dmz gives FPath C:\Data\ and FName Pier1.dmz.
+        ' With no separator the loop ends with i = 0, so FPath is empty and FName is the whole
+        ' string. An empty input yields two empty strings.
         Dim i As Integer
         '
         If Len(Moji) > 0 Then
             For i = Len(Moji) To 1 Step -1
-                If Mid(Moji, i, 1) = "\" Then
+                If Mid(Moji, i, 1) = "\" Or Mid(Moji, i, 1) = IO.Path.DirectorySeparatorChar Then
                     Exit For
                 End If
             Next i

@@ -510,8 +510,8 @@ Partial Public Class FrmMain
             Next
             Tab_gm(Index).Enabled = True
             Tab_gm(Index).Visible = True
-            Tab_gm(Index).Focus()
             SetTabData(Index)
+            Tab_gm(Index).Focus()
             ' Enabled and Visible are set again after SetTabData, so the selected tab ends up
             ' shown whatever state SetTabData left it in.
             Tab_gm(Index).Enabled = True

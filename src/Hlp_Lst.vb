@@ -5,8 +5,8 @@ Module Hlp_Lst
         ' Rows are F1 to F12. Rows 1, 9 and 10 and any unset columns stay Nothing.
         ReDim HlpNm(11, 3)  ' F1 - F12
 
-        HlpPathM = "file:\\\" & Include.NORNELOR_PATH & "\操作説明.pdf"
-        HlpPathN = "file:\\\" & Include.NORNELOR_PATH & "\商品概説.pdf"
+        HlpPathM = "file:///" & Include.NORNELOR_PATH.TrimStart("/"c) & IO.Path.DirectorySeparatorChar & "操作説明.pdf"
+        HlpPathN = "file:///" & Include.NORNELOR_PATH.TrimStart("/"c) & IO.Path.DirectorySeparatorChar & "商品概説.pdf"
         ' Spaces become %20 so the path works as a URL. The #page=N fragment opens the PDF at that
         ' page.
         HlpPathM = HlpPathM.Replace(" ", "%20")

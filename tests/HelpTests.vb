@@ -38,12 +38,7 @@ Public Class HelpTests
                                 f.ToolBt(0).Checked = True
                                 f.Bt_Help0000.PerformClick()
                             End Sub)
-        ' The address is the program's own (file:\\<folder>\操作説明.pdf#page=22), as the argument list hands it on.
-        Dim opened() As String = ProgramHost.Opened()
-        Assert.Single(opened)
-        Assert.StartsWith("file:", opened(0))
-        Assert.Contains(ProgramHost.ProgramDir, opened(0))
-        Assert.EndsWith("操作説明.pdf#page=22", opened(0))
+        Assert.Equal({"file://" & ProgramHost.ProgramDir & "/操作説明.pdf#page=22"}, ProgramHost.Opened())
     End Sub
 
     <Fact>

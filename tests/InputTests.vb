@@ -65,4 +65,28 @@ Public Class InputTests
                             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Opening_a_design_shows_its_values_whatever_box_held_the_cursor()
+        Dim f As FrmMain = ProgramHost.Main()
+        Dim dmz As String = Path.Combine(ProgramHost.ProgramDir, "quay1.dmz")
+        ProgramHost.RunOnUi(Sub()
+                                f.MenuItem_New.PerformClick()
+                                FILE_IO.File_SaveData(dmz, 1, 0)
+                                Dim box As Control = ProgramHost.Box(f, "Txt_gm0004")
+                                box.Focus()
+                                box.Text = "-9.000"
+                                ' 開く: the file name typed into the open dialog.
+                                ProgramHost.OnDialog = Sub(d)
+                                                           ProgramHost.AllControls(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = dmz
+                                                           ProgramHost.Answers.Enqueue("Open")
+                                                       End Sub
+                                f.MenuItem_Open.PerformClick()
+                                ProgramHost.OnDialog = Nothing
+                                Assert.Equal("-7.500", box.Text)
+                                Assert.Equal(-7.5, Include.NORNELOR.khn.kt_lvl)
+                                ' The caption names the file, not its folder.
+                                Assert.Equal(Include.frmMainName & "quay1", f.Text)
+                            End Sub)
+    End Sub
+
 End Class
