@@ -384,6 +384,20 @@ Public Class GARDENIA_GRID
         MyBase.OnEditingControlShowing(e)
     End Sub
 
+    '表示列がグリッドの幅に収まる間は横にスクロールしない（非表示列より右のセルに移ると、Mono は横にずらす）
+    Protected Overrides Sub OnScroll(e As ScrollEventArgs)
+        If e.ScrollOrientation = ScrollOrientation.HorizontalScroll AndAlso HorizontalScrollingOffset > 0 Then
+            Dim w As Integer = Columns.GetColumnsWidth(DataGridViewElementStates.Visible)
+            If RowHeadersVisible Then w += RowHeadersWidth
+            If VerticalScrollBar.Visible Then w += VerticalScrollBar.Width
+            If w <= ClientSize.Width Then
+                HorizontalScrollingOffset = 0
+                Return
+            End If
+        End If
+        MyBase.OnScroll(e)
+    End Sub
+
     '一覧にない値や空欄もそのまま受ける（エラー表示・例外にしない）
     Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
         e.ThrowException = False

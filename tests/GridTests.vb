@@ -96,4 +96,28 @@ Public Class GridTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Corrosion_grid_stays_unscrolled_past_hidden_columns_and_keeps_both_rows()
+        Dim f As FrmMain = ProgramHost.Main()
+        Dim dmz As String = IO.Path.Combine(ProgramHost.ProgramDir, "fsk.dmz")
+        ProgramHost.RunOnUi(
+            Sub()
+                f.MenuItem_New.PerformClick()
+                ShowTab(f, 6)       '腐食
+                Dim g As GARDENIA_GRID = VELRAVIA.My.MyProject.Forms.FrmM_FskSgn.GridofFsyk(0, 0)
+                For r As Integer = 0 To 1
+                    ProgramHost.Edit(g, 0, r, CStr(-r)) : ProgramHost.Edit(g, 1, r, "0.1") : ProgramHost.Edit(g, 2, r, "0.2")
+                    '追加矢板低減率 (the last visible column, right of the hidden 防食方法 columns)
+                    ProgramHost.Edit(g, 5, r, CStr(50 + r))
+                    Assert.Equal(0, g.HorizontalScrollingOffset)
+                Next
+                f.ChkNornelorData()
+                FILE_IO.File_SaveData(dmz, 1, 0)
+                f.MenuItem_New.PerformClick()
+                f.Set_FileOpen_Form(FILE_IO.File_Open(1, dmz))
+                ShowTab(f, 6)
+                Assert.Equal({"0.000", "-1.000", "50", "51"}, {g(0, 0).Value, g(0, 1).Value, g(5, 0).Value, g(5, 1).Value})
+            End Sub)
+    End Sub
+
 End Class
