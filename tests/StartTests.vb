@@ -19,4 +19,16 @@ Public Class StartTests
         Assert.Contains(ProgramHost.StartShown, Function(s) s.Contains("プロテクトキーが見つかりません"))
     End Sub
 
+    <Fact>
+    Public Sub Forms_measure_their_font_as_designed()
+        Dim f As FrmMain = ProgramHost.Main()
+        ProgramHost.RunOnUi(
+            Sub()
+                Assert.Equal(New SizeF(8, 15), f.CurrentAutoScaleDimensions)
+                Using d As New frmAPDKouYaita
+                    Assert.Equal(New SizeF(8, 15), d.CurrentAutoScaleDimensions)
+                End Using
+            End Sub)
+    End Sub
+
 End Class
