@@ -1,0 +1,162 @@
+Imports System.IO
+Imports VELRAVIA
+
+Public Class JobTests
+
+    ' Saves the design, starts a New one, opens the saved file again and shows tab n.
+    Private Shared Sub SaveAndReopen(ByVal f As FrmMain, ByVal name As String, ByVal n As Integer)
+        Dim dmz As String = Path.Combine(ProgramHost.ProgramDir, name & ".dmz")
+        f.ChkNornelorData()
+        FILE_IO.File_SaveData(dmz, 1, 0)
+        f.MenuItem_New.PerformClick()
+        f.Set_FileOpen_Form(FILE_IO.File_Open(1, dmz))
+        f.ToolBt(n).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Exit_with_an_unsaved_edit_asks_to_save_and_cancel_keeps_the_edit()
+        Dim f As FrmMain = ProgramHost.Main()
+        ProgramHost.RunOnUi(
+            Sub()
+                f.MenuItem_New.PerformClick()
+                Dim box As Control = ProgramHost.Box(f, "Txt_gm0004")
+                box.Text = "-9.000"
+                ' 終了 behind the licence check: the tab is read back, then the save question; the user cancels.
+                f.ChkNornelorData()
+                ProgramHost.Shown.Clear()
+                ProgramHost.Answers.Enqueue("Cancel")
+                Dim answer As Integer = FILE_IO.SaveCheck()
+                ProgramHost.Answers.Clear()
+                Assert.Equal(2, answer)
+                Assert.Contains(ProgramHost.Shown, Function(s) s.Contains("保存確認") AndAlso s.Contains("保存しますか"))
+                Assert.Equal("-9.000", box.Text)
+                Assert.Equal(-9.0, Include.NORNELOR.khn.kt_lvl)
+                Assert.Equal(-1, FILE_IO.FState.Dirty)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tie_size_ticked_and_wale_unticked_come_back_from_the_design_file()
+        Dim f As FrmMain = ProgramHost.Main()
+        ProgramHost.RunOnUi(
+            Sub()
+                Dim tzi = VELRAVIA.My.MyProject.Forms.FrmM_TziSgn
+                f.MenuItem_New.PerformClick()
+                f.Tool_Bt03.PerformClick()
+                Application.DoEvents()
+                ' The New design ticks tie rods 2-4 and every wale; the user ticks rod 6 and unticks wale 1.
+                Dim rods As CheckedListBox = tzi.ChkLst_gm02A, wales As CheckedListBox = tzi.ChkLst_gm02H
+                Assert.False(rods.GetItemChecked(6))
+                Assert.True(wales.GetItemChecked(1))
+                rods.SetItemChecked(6, True) : rods.SelectedIndex = 6
+                wales.SetItemChecked(1, False) : wales.SelectedIndex = 1
+                SaveAndReopen(f, "tie", 3)
+                Assert.Equal({2, 3, 4, 6}, Enumerable.Range(1, rods.Items.Count - 1).Where(Function(i) rods.GetItemChecked(i)).ToArray())
+                Assert.False(wales.GetItemChecked(1))
+                Assert.False(wales.GetItemChecked(0))
+                Assert.True(wales.GetItemChecked(2))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub User_earth_pressure_takes_levels_from_the_soil_layers_and_comes_back_from_the_design_file()
+        Dim f As FrmMain = ProgramHost.Main()
+        ProgramHost.RunOnUi(
+            Sub()
+                f.MenuItem_New.PerformClick()
+                f.Tool_Bt05.PerformClick()
+                Application.DoEvents()
+                ' 海側, first case page: する, then 高さ取得 and a pressure at the top of the first row.
+                Dim page As TabPage = ProgramHost.AllControls(VELRAVIA.My.MyProject.Forms.FrmM_NinDos.Tab_C005.TabPages(0)).OfType(Of TabControl)().First().TabPages(0)
+                Dim g As GARDENIA_GRID = ProgramHost.AllControls(page).OfType(Of GARDENIA_GRID)().First()
+                CType(ProgramHost.AllControls(page).First(Function(c) c.Name = "Opt_gm051"), RadioButton).Checked = True
+                CType(ProgramHost.AllControls(page).First(Function(c) c.Name = "Btn_gm0400"), Button).PerformClick()
+                ' The sea-side layers of the New design start at -7.5 and -12.0; the last row ends at 矢板下端高 -18.0.
+                Assert.Equal({"-7.500", "-12.000", "-12.000", "-18.000", ""}, {g(0, 0).Value, g(1, 0).Value, g(0, 1).Value, g(1, 1).Value, g(0, 2).Value})
+                ProgramHost.Edit(g, 2, 0, "12.5")
+                SaveAndReopen(f, "nindos", 5)
+                Assert.Equal({"-7.500", "-12.000", "12.500", "-18.000"}, {g(0, 0).Value, g(1, 0).Value, g(2, 0).Value, g(1, 1).Value})
+                Assert.Equal(2, Include.NORNELOR.NDs.NLt(0).Dkt(0).count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Model_diagram_steps_its_cases_and_detaches_into_its_own_window_and_back()
+        Dim f As FrmMain = ProgramHost.Main()
+        ProgramHost.RunOnUi(
+            Sub()
+                Dim msk = VELRAVIA.My.MyProject.Forms.FrmM_MskDat
+                f.MenuItem_New.PerformClick()
+                f.Tool_Bt07.PerformClick()
+                Application.DoEvents()
+                msk.Btn_gm0700.PerformClick()      ' <<
+                Dim first As String = Pixels(msk.Pic_gm0700)
+                Assert.Equal("永続状態", msk.Cmb_gm0700.Text)
+                msk.Btn_gm0702.PerformClick()      ' >
+                Assert.Equal("L1地震動", msk.Cmb_gm0700.Text)
+                Assert.NotEqual(first, Pixels(msk.Pic_gm0700))
+                msk.Btn_gm0701.PerformClick()      ' <
+                Assert.Equal("永続状態", msk.Cmb_gm0700.Text)
+                Assert.Equal(first, Pixels(msk.Pic_gm0700))
+                ' A double-click on the page detaches it into its own window; closing that window docks it back.
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(msk.Tab_P070, {EventArgs.Empty})
+                Dim w = VELRAVIA.My.MyProject.Forms.frmMSK
+                Assert.True(w.Visible)
+                Assert.Same(w, msk.Tab_C007.Parent)
+                w.Close()
+                Assert.Same(f, msk.Tab_C007.Parent)
+                Assert.Equal(0, CInt(msk.Tab_C007.Tag))
+            End Sub)
+    End Sub
+
+    Private Shared Function Pixels(ByVal p As PictureBox) As String
+        Dim b As Bitmap = CType(p.Image, Bitmap)
+        Dim sb As New Text.StringBuilder
+        For y As Integer = 0 To b.Height - 1 Step 3
+            For x As Integer = 0 To b.Width - 1 Step 3
+                sb.Append(b.GetPixel(x, y).ToArgb().ToString("x"))
+            Next
+        Next
+        Return sb.ToString()
+    End Function
+
+    <Fact>
+    Public Sub Pile_added_in_the_settings_dialog_is_listed_with_its_number_and_comes_back_from_the_design_file()
+        Dim f As FrmMain = ProgramHost.Main()
+        ProgramHost.OnDialog = Sub(d)
+                                   Dim w = TryCast(d, frmAPDKouYaita)
+                                   If w Is Nothing Then Return
+                                   Dim g = w.GridofAPDKKnY
+                                   g(0, 0).Value = "SP-TEST" : g(1, 0).Value = "Ｚ形矢板" : g(2, 0).Value = "500" : g(3, 0).Value = "40000" : g(4, 0).Value = "2000"
+                                   w.Btn_OK.PerformClick()
+                               End Sub
+        Try
+            ProgramHost.RunOnUi(Sub()
+                                    f.MenuItem_New.PerformClick()
+                                    f.MenuItem_APD00.PerformClick()
+                                End Sub)
+        Finally
+            ProgramHost.OnDialog = Nothing
+        End Try
+        ProgramHost.RunOnUi(
+            Sub()
+                Dim lst As CheckedListBox = VELRAVIA.My.MyProject.Forms.FrmM_YitSgn.ChkLst_gm01
+                ' 矢板 tab, 任意 list: the added pile after the 14 catalogue piles, marked *, numbered 1.
+                Dim listed As Action = Sub()
+                                           Assert.Equal(15, lst.Items.Count)
+                                           Assert.StartsWith("SP-TEST", CStr(lst.Items(14)))
+                                           Assert.Contains("*Ｚ形", CStr(lst.Items(14)))
+                                           With Include.NORNELOR.Nya
+                                               Assert.Equal({1.0, 1.0, 2000.0}, {.no(14), .dsw(14), .ZZ(14)})
+                                           End With
+                                       End Sub
+                f.Tool_Bt02.PerformClick()
+                Application.DoEvents()
+                listed()
+                SaveAndReopen(f, "pile", 2)
+                listed()
+            End Sub)
+    End Sub
+
+End Class
