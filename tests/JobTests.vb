@@ -105,6 +105,7 @@ Public Class JobTests
                 Assert.True(w.Visible)
                 Assert.Same(w, msk.Tab_C007.Parent)
                 w.Close()
+                Application.DoEvents()
                 Assert.Same(f, msk.Tab_C007.Parent)
                 Assert.Equal(0, CInt(msk.Tab_C007.Tag))
             End Sub)
