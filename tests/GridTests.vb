@@ -99,7 +99,6 @@ Public Class GridTests
     <Fact>
     Public Sub Corrosion_grid_stays_unscrolled_past_hidden_columns_and_keeps_both_rows()
         Dim f As FrmMain = ProgramHost.Main()
-        Dim dmz As String = IO.Path.Combine(ProgramHost.ProgramDir, "fsk.dmz")
         ProgramHost.RunOnUi(
             Sub()
                 f.MenuItem_New.PerformClick()
@@ -111,11 +110,7 @@ Public Class GridTests
                     ProgramHost.Edit(g, 5, r, CStr(50 + r))
                     Assert.Equal(0, g.HorizontalScrollingOffset)
                 Next
-                f.ChkNornelorData()
-                FILE_IO.File_SaveData(dmz, 1, 0)
-                f.MenuItem_New.PerformClick()
-                f.Set_FileOpen_Form(FILE_IO.File_Open(1, dmz))
-                ShowTab(f, 6)
+                ProgramHost.SaveAndReopen(f, "fsk", 6)
                 Assert.Equal({"0.000", "-1.000", "50", "51"}, {g(0, 0).Value, g(0, 1).Value, g(5, 0).Value, g(5, 1).Value})
             End Sub)
     End Sub

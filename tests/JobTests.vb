@@ -1,18 +1,6 @@
-Imports System.IO
 Imports VELRAVIA
 
 Public Class JobTests
-
-    ' Saves the design, starts a New one, opens the saved file again and shows tab n.
-    Private Shared Sub SaveAndReopen(ByVal f As FrmMain, ByVal name As String, ByVal n As Integer)
-        Dim dmz As String = Path.Combine(ProgramHost.ProgramDir, name & ".dmz")
-        f.ChkNornelorData()
-        FILE_IO.File_SaveData(dmz, 1, 0)
-        f.MenuItem_New.PerformClick()
-        f.Set_FileOpen_Form(FILE_IO.File_Open(1, dmz))
-        f.ToolBt(n).PerformClick()
-        Application.DoEvents()
-    End Sub
 
     <Fact>
     Public Sub Exit_with_an_unsaved_edit_asks_to_save_and_cancel_keeps_the_edit()
@@ -51,7 +39,7 @@ Public Class JobTests
                 Assert.True(wales.GetItemChecked(1))
                 rods.SetItemChecked(6, True) : rods.SelectedIndex = 6
                 wales.SetItemChecked(1, False) : wales.SelectedIndex = 1
-                SaveAndReopen(f, "tie", 3)
+                ProgramHost.SaveAndReopen(f, "tie", 3)
                 Assert.Equal({2, 3, 4, 6}, Enumerable.Range(1, rods.Items.Count - 1).Where(Function(i) rods.GetItemChecked(i)).ToArray())
                 Assert.False(wales.GetItemChecked(1))
                 Assert.False(wales.GetItemChecked(0))
@@ -75,7 +63,7 @@ Public Class JobTests
                 ' The sea-side layers of the New design start at -7.5 and -12.0; the last row ends at 矢板下端高 -18.0.
                 Assert.Equal({"-7.500", "-12.000", "-12.000", "-18.000", ""}, {g(0, 0).Value, g(1, 0).Value, g(0, 1).Value, g(1, 1).Value, g(0, 2).Value})
                 ProgramHost.Edit(g, 2, 0, "12.5")
-                SaveAndReopen(f, "nindos", 5)
+                ProgramHost.SaveAndReopen(f, "nindos", 5)
                 Assert.Equal({"-7.500", "-12.000", "12.500", "-18.000"}, {g(0, 0).Value, g(1, 0).Value, g(2, 0).Value, g(1, 1).Value})
                 Assert.Equal(2, Include.NORNELOR.NDs.NLt(0).Dkt(0).count)
             End Sub)
@@ -155,7 +143,7 @@ Public Class JobTests
                 f.Tool_Bt02.PerformClick()
                 Application.DoEvents()
                 listed()
-                SaveAndReopen(f, "pile", 2)
+                ProgramHost.SaveAndReopen(f, "pile", 2)
                 listed()
             End Sub)
     End Sub

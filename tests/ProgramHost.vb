@@ -70,6 +70,17 @@ Public Module ProgramHost
         g.EndEdit()
     End Sub
 
+    ' Saves the design, starts a New one, opens the saved file again and shows tab n.
+    Public Sub SaveAndReopen(ByVal f As FrmMain, ByVal name As String, ByVal n As Integer)
+        Dim dmz As String = Path.Combine(ProgramHost.ProgramDir, name & ".dmz")
+        f.ChkNornelorData()
+        FILE_IO.File_SaveData(dmz, 1, 0)
+        f.MenuItem_New.PerformClick()
+        f.Set_FileOpen_Form(FILE_IO.File_Open(1, dmz))
+        f.ToolBt(n).PerformClick()
+        Application.DoEvents()
+    End Sub
+
     Public Function Box(ByVal f As Form, ByVal name As String) As Control
         Return f.Controls.Find(name, True)(0)
     End Function
