@@ -542,8 +542,14 @@ Partial Public Class FrmM_DosJkn
         Grid.RowHeadersWidth = 49
 
         '幅（表示列＋縦スクロールバー）と高さ（10行分）
+        Dim tWidth As Long = Grid.RowHeadersWidth
+        For i = 0 To Grid.ColumnCount - 1
+            If Grid.Columns(i).Visible = True Then
+                tWidth = tWidth + Grid.Columns(i).Width
+            End If
+        Next
         Grid.BorderStyle = BorderStyle.None
-        Grid.Width = Grid.RowHeadersWidth + Grid.Columns.GetColumnsWidth(DataGridViewElementStates.Visible) + 18
+        Grid.Width = CInt(tWidth) + 18
         Grid.Height = Grid.ColumnHeadersHeight + Grid.Rows(0).Height * 10
 
         ' Set_Grid_Doso_Data と同じ書式

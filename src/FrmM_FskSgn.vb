@@ -508,8 +508,14 @@ Partial Class FrmM_FskSgn
         Next
 
         '幅（表示列＋縦スクロールバー）と高さ（5行分）
+        Dim tWidth As Long = Grid.RowHeadersWidth
+        For i = 0 To Grid.ColumnCount - 1
+            If Grid.Columns(i).Visible = True Then
+                tWidth = tWidth + Grid.Columns(i).Width
+            End If
+        Next
         Grid.BorderStyle = BorderStyle.None
-        Grid.Width = Grid.RowHeadersWidth + Grid.Columns.GetColumnsWidth(DataGridViewElementStates.Visible) + 18
+        Grid.Width = CInt(tWidth) + 18
         Grid.Height = 1 + Grid.Rows(0).Height * 5
 
         ' Set_Grid_Fsk_Data と同じ書式

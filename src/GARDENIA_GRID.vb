@@ -384,18 +384,19 @@ Public Class GARDENIA_GRID
         MyBase.OnEditingControlShowing(e)
     End Sub
 
-    '表示列がグリッドの幅に収まる間は横にスクロールしない（非表示列より右のセルに移ると、Mono は横にずらす）
-    Protected Overrides Sub OnScroll(e As ScrollEventArgs)
-        If e.ScrollOrientation = ScrollOrientation.HorizontalScroll AndAlso HorizontalScrollingOffset > 0 Then
-            Dim w As Integer = Columns.GetColumnsWidth(DataGridViewElementStates.Visible)
-            If RowHeadersVisible Then w += RowHeadersWidth
-            If VerticalScrollBar.Visible Then w += VerticalScrollBar.Width
-            If w <= ClientSize.Width Then
-                HorizontalScrollingOffset = 0
-                Return
-            End If
-        End If
-        MyBase.OnScroll(e)
+    Public Sub New()
+        AddHandler HorizontalScrollBar.ValueChanged, AddressOf HorizontalScrollBar_ValueChanged
+    End Sub
+
+    '表示列がグリッドの幅に収まる間は横にスクロールしない（非表示列より右のセルに移ると、Mono は Scroll を起こさずに横のスクロールバーを進める）
+    Private Sub HorizontalScrollBar_ValueChanged(sender As Object, e As EventArgs)
+        If HorizontalScrollBar.Value = 0 Then Return
+        Dim w As Integer = If(RowHeadersVisible, RowHeadersWidth, 0)
+        For Each c As DataGridViewColumn In Columns
+            If c.Visible Then w += c.Width
+        Next
+        If VerticalScrollBar.Visible Then w += VerticalScrollBar.Width
+        If w <= ClientSize.Width Then HorizontalScrollBar.Value = 0
     End Sub
 
     '一覧にない値や空欄もそのまま受ける（エラー表示・例外にしない）

@@ -13,6 +13,12 @@ Public Class GridTests
         Application.DoEvents()
     End Sub
 
+    'グリッドの幅が行見出しと表示列をすべて収める（幅は列そのものから足し上げる）
+    Private Shared Sub AssertShowsEveryVisibleColumn(g As DataGridView)
+        Dim w As Integer = g.RowHeadersWidth + g.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Sum(Function(c) c.Width)
+        Assert.True(g.Width >= w, g.Name & ": " & g.Width & " < " & w)
+    End Sub
+
     <Fact>
     Public Sub Numeric_cells_are_reformatted_blank_stays_blank_and_combo_lists_its_items()
         Dim f As FrmMain = ProgramHost.Main()
@@ -65,6 +71,8 @@ Public Class GridTests
                 Assert.Equal(New Object() {"砂質土", "粘性土", "土圧 0"}, CType(frm.GridofDoso02.Columns(1), DataGridViewComboBoxColumn).Items.Cast(Of Object).ToArray())
                 Assert.Equal(New Object() {"砂質土", "粘性土"}, CType(frm.GridofDoso00.Columns(1), DataGridViewComboBoxColumn).Items.Cast(Of Object).ToArray())
                 Assert.Equal(12, frm.GridofDoso00.ColumnCount)
+                AssertShowsEveryVisibleColumn(frm.GridofDoso00)
+                AssertShowsEveryVisibleColumn(frm.GridofDoso02)
             End Sub)
     End Sub
 
@@ -78,6 +86,7 @@ Public Class GridTests
                 Dim frm = VELRAVIA.My.MyProject.Forms.FrmM_YitSgn
                 Dim g As GARDENIA_GRID = frm.GridofKKnYaita1
                 g.Visible = True
+                AssertShowsEveryVisibleColumn(g)
                 Dim kky = Include_KokanY.Ktg(0)
                 Assert.Equal(kky.Gk.Select(Function(k) Format(k.Kei, "#0.0")).ToArray(),
                              CType(g.Columns(0), DataGridViewComboBoxColumn).Items.Cast(Of Object).ToArray())
@@ -104,11 +113,20 @@ Public Class GridTests
                 f.MenuItem_New.PerformClick()
                 ShowTab(f, 6)       '腐食
                 Dim g As GARDENIA_GRID = VELRAVIA.My.MyProject.Forms.FrmM_FskSgn.GridofFsyk(0, 0)
+                AssertShowsEveryVisibleColumn(g)
+                Dim enter = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 For r As Integer = 0 To 1
                     ProgramHost.Edit(g, 0, r, CStr(-r)) : ProgramHost.Edit(g, 1, r, "0.1") : ProgramHost.Edit(g, 2, r, "0.2")
-                    '追加矢板低減率 (the last visible column, right of the hidden 防食方法 columns)
-                    ProgramHost.Edit(g, 5, r, CStr(50 + r))
+                    '追加矢板低減率 (the last visible column, right of the hidden 防食方法 columns), ended with Enter as the user does
+                    g.CurrentCell = g(5, r)
+                    g.BeginEdit(True)
+                    g.EditingControl.Text = CStr(50 + r)
+                    enter.Invoke(g, {Keys.Enter})
                     Assert.Equal(0, g.HorizontalScrollingOffset)
+                    Assert.Equal(New Point(5, r + 1), g.CurrentCellAddress)
+                    'a click under the 海側 header (column 1) in the next row lands in column 1
+                    Dim hit = g.HitTest(g.RowHeadersWidth + g.Columns(0).Width + g.Columns(1).Width \ 2, g.Rows(0).Height * (r + 1) + 10)
+                    Assert.Equal({1, r + 1}, {hit.ColumnIndex, hit.RowIndex})
                 Next
                 ProgramHost.SaveAndReopen(f, "fsk", 6)
                 Assert.Equal({"0.000", "-1.000", "50", "51"}, {g(0, 0).Value, g(0, 1).Value, g(5, 0).Value, g(5, 1).Value})
