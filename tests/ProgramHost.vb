@@ -28,6 +28,12 @@ Public Module ProgramHost
             t.IsBackground = True
             t.Start()
             ready.WaitOne()
+            ' At the end of the run the UI thread leaves its loop itself: aborted at the unload in the middle of a
+            ' paint, it left the finalization of the domain to time out, and the runner lost its summary.
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                                 ui.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                                 t.Join(10000)
+                                                             End Sub
             ProgramDir = Path.Combine(Path.GetTempPath(), "velravia-" & Guid.NewGuid().ToString("N"))
             CopyDir(AppDomain.CurrentDomain.BaseDirectory, ProgramDir)
             ' A program on PATH standing in for the desktop's opener: it writes down what it is asked to open.
