@@ -611,14 +611,22 @@ Module Draw_Dan
 
         Pic_bm.Clear(Color.Black)
 
-        If nsw < 0 Then Exit Sub
+        If nsw < 0 Then
+            fontt.Dispose()
+            Smallt.Dispose()
+            Exit Sub
+        End If
 
         z = 0
         For sh As Integer = 0 To 2
             z = z + Include.NORNELOR.Dos.Ds(sh).count
         Next sh
 
-        If z = 0 Then Exit Sub
+        If z = 0 Then
+            fontt.Dispose()
+            Smallt.Dispose()
+            Exit Sub
+        End If
 
         Try
 
@@ -634,7 +642,11 @@ Module Draw_Dan
 
             ' Nothing beyond the black background is drawn until Set_Cmb_Dsp has found at least
             ' one case.
-            If kdw_Num = 0 Then Exit Sub
+            If kdw_Num = 0 Then
+                fontt.Dispose()
+                Smallt.Dispose()
+                Exit Sub
+            End If
 
             ReDim ckx(2)
             ReDim cky(2)
@@ -1358,12 +1370,12 @@ Module Draw_Dan
         End Select
     End Sub
     ''' <summary>
-    ''' Pixel to model, the inverse of the drawing transform with zx_min and zy_min as the origin; y
+    ''' Pixel to model, the inverse of the drawing transform with zx_min and the shifted GY as the origin; y
     ''' is flipped because screen y grows downward.
     ''' </summary>
     Public Sub GzToKz(ByVal Gx As Integer, ByVal Gy As Integer, ByRef kx As Double, ByRef ky As Double)
         kx = (Gx - zx_min) / z_scl + x_min
-        ky = -(Gy - zy_min) / z_scl + y_max
+        ky = -(Gy - Draw_Dan.GY) / z_scl + y_max
     End Sub
     ''' <summary>
     ''' The result leaves out the GX and GY offsets that the drawing code adds.

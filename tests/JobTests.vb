@@ -87,6 +87,10 @@ Public Class JobTests
                 msk.Btn_gm0701.PerformClick()      ' <
                 Assert.Equal("永続状態", msk.Cmb_gm0700.Text)
                 Assert.Equal(first, Pixels(msk.Pic_gm0700))
+                ' The wheel zooms about the point under the pointer: the layer boundary there stays in its row.
+                Dim r As Integer = Boundary(msk.Pic_gm0700, 120, msk.Pic_gm0700.Image.Height \ 2)
+                Raise(msk.Pic_gm0700, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 120, r, 120))
+                Assert.InRange(Boundary(msk.Pic_gm0700, 120, r), r - 2, r + 2)
                 ' A double-click on the page detaches it into its own window; closing that window docks it back.
                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(msk.Tab_P070, {EventArgs.Empty})
                 Dim w = VELRAVIA.My.MyProject.Forms.frmMSK
@@ -98,6 +102,20 @@ Public Class JobTests
                 Assert.Equal(0, CInt(msk.Tab_C007.Tag))
             End Sub)
     End Sub
+
+    Private Shared Sub Raise(ByVal c As Control, ByVal handler As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ' The row, nearest to near, where column x of the picture changes colour.
+    Private Shared Function Boundary(ByVal p As PictureBox, ByVal x As Integer, ByVal near As Integer) As Integer
+        Dim b As Bitmap = CType(p.Image, Bitmap)
+        Dim best As Integer = -1
+        For y As Integer = 1 To b.Height - 1
+            If b.GetPixel(x, y) <> b.GetPixel(x, y - 1) AndAlso (best < 0 OrElse Math.Abs(y - near) < Math.Abs(best - near)) Then best = y
+        Next
+        Return best
+    End Function
 
     Private Shared Function Pixels(ByVal p As PictureBox) As String
         Dim b As Bitmap = CType(p.Image, Bitmap)
