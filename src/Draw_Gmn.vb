@@ -929,6 +929,8 @@ Module Draw_Gmn
             Pic_bm.DrawString("下限値に上限値の値を採用します", f_9, Brushes.White, x1, y1)
         End If
 
+        f_9.Dispose() : f_8.Dispose()
+
         Pic_gm.Invalidate()
     End Sub
 
@@ -985,6 +987,7 @@ Module Draw_Gmn
         Pic_bm.DrawLine(Pens.White, x1!, y1, x1 + 100, y1)
         Pic_bm.DrawString("DL", f_11, Brushes.White, x1 + 110, y1 - 10)
 
+        f_11.Dispose()
         Pic_gm.Invalidate()
     End Sub
 
@@ -1040,6 +1043,7 @@ Module Draw_Gmn
         Pic_bm.FillPolygon(Brushes.Gold, px)
         Pic_bm.DrawPolygon(Pens.White, px)
 
+        f_11.Dispose()
         Pic_gm.Invalidate()
     End Sub
 
@@ -1099,7 +1103,7 @@ Module Draw_Gmn
         ' A Double compared with Nothing is a test for 0. This stops when the x or y values have
         ' no extent. It stops before the picture is cleared, so the previous drawing stays on
         ' screen and no repaint is requested.
-        If (dim1 = Nothing Or dim2 = Nothing) Then Exit Sub
+        If (dim1 = Nothing Or dim2 = Nothing) Then f_9.Dispose() : Exit Sub
 
         If (dim1 > dim2) Then
             daido = dim1
@@ -1356,6 +1360,8 @@ Module Draw_Gmn
         Pic_bm.DrawString("海側", f_14, Brushes.White, 5, 5)
         Pic_bm.DrawString("陸側", f_14, Brushes.White, x2 - 5 - 36 * f_scl!, 5)
 
+        f_11.Dispose()
+        f_14.Dispose()
         Pic_gm.Invalidate()
     End Sub
 
@@ -1449,6 +1455,7 @@ Module Draw_Gmn
             Pic_bm.DrawString(s, f_10, Brushes.Yellow, x1, y1)
         End If
 
+        f_10.Dispose()
         Pic_gm.Invalidate()
     End Sub
 
