@@ -47,10 +47,10 @@ Public Class Draw_NDs
         ' Both start at 0, so the X range always includes 0 and x_min is never above 0.
         Dim w_max As Double, w_min As Double
         For i As Integer = 0 To Grid.Rows.Count - 1
-            ' Stops at the first row with any empty cell in columns 0 to 3, so rows after a gap
-            ' are not measured.
+            ' Skips any row with an empty cell in columns 0 to 3, and rows after a gap
+            ' are still measured.
             If Not (Grid.Rows(i).Cells(0).Value <> "" And Grid.Rows(i).Cells(1).Value <> "" And Grid.Rows(i).Cells(2).Value <> "" And Grid.Rows(i).Cells(3).Value <> "") Then
-                Exit For
+                Continue For
             Else
                 If w_max < Val(Grid.Rows(i).Cells(2).Value) Then
                     w_max = Val(Grid.Rows(i).Cells(2).Value)
@@ -133,8 +133,8 @@ Public Class Draw_NDs
 
         Dim c_l As Double = (y_min + y_max) / 2
         ' 　描画領域半分を同スケールで広げる
-        y_min = c_l - w_Valu / y_scl / 2
-        y_max = c_l + w_Valu / y_scl / 2
+        y_min = c_l - (zy_max - zy_min) / y_scl / 2
+        y_max = c_l + (zy_max - zy_min) / y_scl / 2
 
     End Sub
     '==========================================================
