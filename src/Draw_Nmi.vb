@@ -108,6 +108,7 @@ Module Draw_Nmi
         ' Invalidate asks the picture box to repaint so the new drawing appears. Without it, the
         ' drawing would show only at the next repaint.
         Pic_gm.Invalidate()
+        T_Font.Dispose()
 
     End Sub
     Public Sub Draw_Goda(ByVal gx As Single, ByVal gy As Single, ByVal ty As Single, ByVal cy As Single, ByVal Pic_bm As Graphics, _
@@ -152,6 +153,7 @@ Module Draw_Nmi
 
         Call Draw_Suii_mark(19, cy, Pic_bm, Pens.Cyan)
         Pic_bm.DrawString("合田式", T_Font, Brushes.White, 325, 5)
+        T_Font.Dispose()
     End Sub
     ''' <summary>
     ''' The parameter order here is gx, gy, hx, unlike the gx, hx, gy of the other routines, and
@@ -212,6 +214,7 @@ Module Draw_Nmi
 
         Pic_bm.DrawString("動水圧", T_Font, Brushes.White, 325, 5)
 
+        T_Font.Dispose()
     End Sub
     Public Sub Draw_Tanimoto(ByVal gx As Single, ByVal hx As Single, ByVal gy As Single, ByVal ty As Single, _
                              ByVal cy As Single, ByVal hy As Single, _
@@ -351,6 +354,10 @@ Module Draw_Nmi
             Case 3
                 Pic_bm.DrawString("谷本式（消波ブロック被覆堤）", T_Font, Brushes.White, 180, 5)
         End Select
+        T_Font.Dispose()
+        S_Font.Dispose()
+        s_Font2.Dispose()
+        b_Font.Dispose()
     End Sub
     ''' <summary>
     ''' This matches Draw_Tanimoto except that the zero-pressure point and the top of η* are at ty -
@@ -478,6 +485,7 @@ Module Draw_Nmi
             Case 3
                 Pic_bm.DrawString("谷本式（消波ブロック被覆堤）", T_Font, Brushes.White, 180, 5)
         End Select
+        T_Font.Dispose() : S_Font.Dispose() : s_Font2.Dispose() : b_Font.Dispose()
     End Sub
     Public Sub Draw_SuiiSa(ByVal gx As Single, ByVal hx As Single, ByVal gy As Single, ByVal ty As Single, ByVal cy As Single, _
                            ByVal hy As Single, _
@@ -637,6 +645,7 @@ Module Draw_Nmi
             Pic_bm.DrawString("静水圧差による算定式", T_Font, Brushes.White, 10, 5)
         End If
 
+        T_Font.Dispose() : S_Font.Dispose() : s_Font2.Dispose() : b_Font.Dispose()
     End Sub
 
     Public Sub Draw_SuiiSa_n(ByVal gx As Single, ByVal hx As Single, ByVal gy As Single, ByVal ty As Single, ByVal cy As Single, _
@@ -782,6 +791,7 @@ Module Draw_Nmi
             Pic_bm.DrawString("静水圧差による算定式", T_Font, Brushes.White, 10, 5)
         End If
 
+        T_Font.Dispose() : S_Font.Dispose() : s_Font2.Dispose() : b_Font.Dispose()
     End Sub
     Public Sub Draw_Suikoken(ByVal gx As Single, ByVal hx As Single, ByVal gy As Single, ByVal ty As Single, ByVal cy As Single, _
                             ByVal hy As Single, _
@@ -978,5 +988,6 @@ Module Draw_Nmi
             Pic_bm.DrawPolygon(Pn, pt)
             Pic_bm.DrawString("水工研提案式", T_Font, Brushes.White, 10, 5)
         End If
+        T_Font.Dispose() : S_Font.Dispose() : s_Font2.Dispose() : b_Font.Dispose()
     End Sub
 End Module
