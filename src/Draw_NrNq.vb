@@ -30,7 +30,9 @@ Module Draw_NrNq
         x0_log10 = CSng(Math.Log10(200))
         x1_log10 = CSng(Math.Log10(1))
 
+        Dim oldImage As Image = Pic_gm.Image
         Pic_gm.Image = New Bitmap(Pic_gm.ClientRectangle.Width, Pic_gm.ClientRectangle.Height)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         g = Graphics.FromImage(Pic_gm.Image)
 
         x_left = Pic_gm.ClientRectangle.Left + 30
@@ -100,8 +102,7 @@ Module Draw_NrNq
             If x = 15 Then
                 Str = Format(x, "#0")
                 g.DrawString(Str, Font10, Brushes.LightGray, CSng(Ix0 - Len(Str) * 9 / 4), CSng(Iy0 + 5))
-            End If
-            If x Mod 5 = 0 Then
+            ElseIf x Mod 5 = 0 Then
                 Str = Format(x, "#0")
                 g.DrawString(Str, Font10, Brushes.LightGray, CSng(Ix0 - Len(Str) * 9 / 4), CSng(Iy0 + 5))
             End If
@@ -127,8 +128,8 @@ Module Draw_NrNq
 
         ' The label follows the last segment's end point. If no segment was drawn, it uses the end
         ' point of the last grid line.
-        Str = "N" : g.DrawString(Str, Font12, Brushes.Red, CSng(Ix0 + 10), CSng(Iy0 + 2))
-        Str = "q" : g.DrawString(Str, Font10, Brushes.Red, CSng(Ix0 + 20), CSng(Iy0 + 6))
+        Str = "N" : g.DrawString(Str, Font12, Brushes.Red, CSng(Ix1 + 10), CSng(Iy1 + 2))
+        Str = "q" : g.DrawString(Str, Font10, Brushes.Red, CSng(Ix1 + 20), CSng(Iy1 + 6))
 
         For j As Integer = 1 To Nrq.n - 1
 
@@ -145,8 +146,8 @@ Module Draw_NrNq
         Next j
 
         ' Shifted 18 px up so it does not overlap the Nq label when the curves end close together.
-        Str = "N" : g.DrawString(Str, Font12, Brushes.SkyBlue, CSng(Ix0 + 10), CSng(Iy0 + 2 - 18))
-        Str = "γ" : g.DrawString(Str, Font10, Brushes.SkyBlue, CSng(Ix0 + 20), CSng(Iy0 + 6 - 18))
+        Str = "N" : g.DrawString(Str, Font12, Brushes.SkyBlue, CSng(Ix1 + 10), CSng(Iy1 + 2 - 18))
+        Str = "γ" : g.DrawString(Str, Font10, Brushes.SkyBlue, CSng(Ix1 + 20), CSng(Iy1 + 6 - 18))
 
         Str = "内部摩擦角(度)" : g.DrawString(Str, Font12, Brushes.LightGray, 135, y_bottom_pix + 10)
 
@@ -154,6 +155,11 @@ Module Draw_NrNq
         If sw = True Then
             g.FillRectangle(st, 0, 0, Pic_gm.Width, Pic_gm.Height)
         End If
+
+        g.Dispose()
+        Font10.Dispose()
+        Font12.Dispose()
+        st.Dispose()
 
     End Sub
 
