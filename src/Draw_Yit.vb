@@ -46,9 +46,11 @@ Module Draw_Yit
                 ' Draw_KKYit clears the canvas itself, so the title has to be drawn after it. This
                 ' title never gets the ynm prefix, and the picture box stays visible.
                 Pic_bm.DrawString(Ttl, Fonts, Brushes.White, 10, 5)
+                Fonts.Dispose()
                 Exit Sub
             Case Else
                 Pic_gm.Visible = False
+                Fonts.Dispose()
                 Exit Sub
         End Select
         If ynm <> "" Then
@@ -56,6 +58,7 @@ Module Draw_Yit
         End If
         '文字列の描画
         Pic_bm.DrawString(Ttl, Fonts, Brushes.White, 10, 5)
+        Fonts.Dispose()
 
         ' The second section is drawn on top in Cyan so it stands apart from the first. Each
         ' builder re-dimensions Pt, so the array can be reused.
@@ -77,7 +80,7 @@ Module Draw_Yit
                 Exit Sub
         End Select
 
-        Pic_gm.Visible = False
+        Pic_gm.Visible = True
         '描画領域に再描画
         Pic_gm.Invalidate()
     End Sub

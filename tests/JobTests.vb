@@ -161,6 +161,12 @@ Public Class JobTests
                 f.Tool_Bt02.PerformClick()
                 Application.DoEvents()
                 listed()
+                ' 矢板任意指定, then choosing the pile in the list shows its sketch.
+                Dim yit = VELRAVIA.My.MyProject.Forms.FrmM_YitSgn
+                yit.Opt_gm0202.PerformClick()
+                yit.Tab_C002.SelectedTab = yit.Tab_P021
+                lst.SelectedIndex = 14
+                Assert.True(yit.Pic_gm0201.Visible)
                 ProgramHost.SaveAndReopen(f, "pile", 2)
                 listed()
             End Sub)
