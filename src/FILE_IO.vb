@@ -1142,8 +1142,7 @@ Module FILE_IO
         ' Writes NORNELOR in the layout OpenFileAs reads, always in the newest form. The first line
         ' carries SYS_VER_NUM. OpenFileAs takes the branches matching this layout only when that
         ' number is above 16000, and so also above 13002, 15006 and 12000. sw = 0 clears the dirty
-        ' flag after a successful write. Exceptions are caught and ignored, and the result is
-        ' always 0, so the caller is not told when the file was not written.
+        ' flag after a successful write. A failed write is shown to the user and returns -1.
         Dim i, j, k, n As Integer
         Dim s_wk As String
         Dim nc As Integer
@@ -1934,8 +1933,9 @@ Module FILE_IO
             Call CDY.Copy(NORNELOR)
             If sw = 0 Then FState.Dirty = 0
         Catch e As Exception
+            Call AS_MSG("データを保存できません。" & e.Message, MsgBoxStyle.Critical, "保存エラー", Nothing)
+            Return (-1)
         End Try
-        ' Always 0, whether or not the write succeeded.
         Return 0
     End Function
     '
@@ -2088,7 +2088,7 @@ Module FILE_IO
             Using Sr As New System.IO.StreamWriter("CAL_TM_DAT", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 ' Date on the first line, time on the second.
                 Sr.WriteLine(Format(Now, "yy/MM/dd"))
-                Sr.WriteLine(Format(Now, "hh:mm:ss"))
+                Sr.WriteLine(Format(Now, "HH:mm:ss"))
             End Using ' Using Sr
         Catch e As Exception
         End Try
