@@ -319,6 +319,7 @@ Partial Class FrmM_CalJkn
             For icnt2 = 0 To 2
                 If NORNELOR.Cal.Sj.Fsd(i_Cnt, icnt2) <> CDY.Cal.Sj.Fsd(i_Cnt, icnt2) Then Chk_TabData_Cal = -1
             Next
+            If NORNELOR.Cal.Sj.Gnm(i_Cnt) <> CDY.Cal.Sj.Gnm(i_Cnt) Then Chk_TabData_Cal = -1
         Next i_Cnt
         If NORNELOR.Cal.Sj.Bta <> CDY.Cal.Sj.Bta Then Chk_TabData_Cal = -1
         If NORNELOR.Cal.Sj.Fai <> CDY.Cal.Sj.Fai Then Chk_TabData_Cal = -1
