@@ -55,6 +55,7 @@ Public Class FrmM_MskDat
     Private Sub Btn_gm0710_Click(sender As Object, e As EventArgs) Handles Btn_gm0710.Click
         Mouse_sw = -1
         Disp_mode = -1
+        Raver_DispSW = False
         ' Mouse_sw and Disp_mode are already reset above, so rectangle mode ends even when nothing
         ' is redrawn.
         If File_Moshiki_Flg = False Then Exit Sub

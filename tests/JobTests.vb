@@ -91,6 +91,12 @@ Public Class JobTests
                 Dim r As Integer = Boundary(msk.Pic_gm0700, 120, msk.Pic_gm0700.Image.Height \ 2)
                 Raise(msk.Pic_gm0700, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 120, r, 120))
                 Assert.InRange(Boundary(msk.Pic_gm0700, 120, r), r - 2, r + 2)
+                ' 拡大, a first corner and the pointer moved on, then All: the whole diagram again, with no rectangle left on it.
+                msk.Opt_gm0700.Checked = True
+                Raise(msk.Pic_gm0700, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 30, 30, 0))
+                Raise(msk.Pic_gm0700, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 90, 90, 0))
+                msk.Btn_gm0710.PerformClick()
+                Assert.Equal(first, Pixels(msk.Pic_gm0700))
                 ' A double-click on the page detaches it into its own window; closing that window docks it back.
                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(msk.Tab_P070, {EventArgs.Empty})
                 Dim w = VELRAVIA.My.MyProject.Forms.frmMSK
