@@ -290,6 +290,11 @@ Public Class FrmM_NinDos_Dat
                     GridofDList.Rows(i).Cells(1).Value = Format(.Dos.Ds(P_Index).lv(i + 1), "#0.000")
                 End If
             Next
+            For i = .Dos.Ds(P_Index).count To GridofDList.Rows.Count - 1
+                For j = 0 To GridofDList.Columns.Count - 1
+                    GridofDList.Rows(i).Cells(j).Value = ""
+                Next
+            Next
 
         End With
     End Sub

@@ -59,6 +59,9 @@ Public Class JobTests
                 Dim page As TabPage = ProgramHost.AllControls(VELRAVIA.My.MyProject.Forms.FrmM_NinDos.Tab_C005.TabPages(0)).OfType(Of TabControl)().First().TabPages(0)
                 Dim g As GARDENIA_GRID = ProgramHost.AllControls(page).OfType(Of GARDENIA_GRID)().First()
                 CType(ProgramHost.AllControls(page).First(Function(c) c.Name = "Opt_gm051"), RadioButton).Checked = True
+                ' A third row typed before 高さ取得 is blanked, as the soil has two layers.
+                ProgramHost.Edit(g, 0, 2, "-20.0")
+                ProgramHost.Edit(g, 1, 2, "-25.0")
                 CType(ProgramHost.AllControls(page).First(Function(c) c.Name = "Btn_gm0400"), Button).PerformClick()
                 ' The sea-side layers of the New design start at -7.5 and -12.0; the last row ends at 矢板下端高 -18.0.
                 Assert.Equal({"-7.500", "-12.000", "-12.000", "-18.000", ""}, {g(0, 0).Value, g(1, 0).Value, g(0, 1).Value, g(1, 1).Value, g(0, 2).Value})
