@@ -281,6 +281,9 @@ Public Class FrmM_TziSgn
                 If NORNELOR.Tai.Tz(i).sw(j) <> CDY.Tai.Tz(i).sw(j) Then err = -1
             Next
         Next
+        For j = 0 To NORNELOR.Hrs.count
+            If NORNELOR.Tai.Hrs.sw(j) <> CDY.Tai.Hrs.sw(j) Then err = -1
+        Next
         Return (err)
     End Function
 
