@@ -309,13 +309,13 @@ Partial Public Class FrmM_YitSgn
     End Sub
     Private Sub Set_List_Yaita_Data(ByVal Lst As CheckedListBox)
 
-        ' Rows are checked by NORNELOR.Nya index j. dsw 0 entries are matched against kyno and dsw 1
+        ' Rows are checked at the row of NORNELOR.Nya index j. dsw 0 entries are matched against kyno and dsw 1
         ' entries against ayno, and the first match for each stored number ends the search.
         For i As Integer = 0 To NORNELOR.Kzi.ny.kycc - 1
             For j As Integer = 0 To NORNELOR.Nya.count - 1
                 If NORNELOR.Nya.dsw(j) = 0 Then
                     If NORNELOR.Kzi.ny.kyno(i) = NORNELOR.Nya.no(j) Then
-                        Lst.SetItemChecked(j, True)
+                        If Yaita_Row(j) >= 0 Then Lst.SetItemChecked(Yaita_Row(j), True)
                         Exit For
                     End If
                 End If
@@ -325,7 +325,7 @@ Partial Public Class FrmM_YitSgn
             For j As Integer = 0 To NORNELOR.Nya.count - 1
                 If NORNELOR.Nya.dsw(j) = 1 Then
                     If NORNELOR.Kzi.ny.ayno(i) = NORNELOR.Nya.no(j) Then
-                        Lst.SetItemChecked(j, True)
+                        If Yaita_Row(j) >= 0 Then Lst.SetItemChecked(Yaita_Row(j), True)
                         Exit For
                     End If
                 End If
@@ -339,7 +339,7 @@ Partial Public Class FrmM_YitSgn
             NORNELOR.Kzi.ny.kycc = 0
             NORNELOR.Kzi.ny.aycc = 0
             For i As Integer = 0 To NORNELOR.Nya.count - 1
-                If Lst.GetItemChecked(i) = True Then
+                If Yaita_Row(i) >= 0 AndAlso Lst.GetItemChecked(Yaita_Row(i)) = True Then
                     If NORNELOR.Nya.dsw(i) = 0 Then
                         NORNELOR.Kzi.ny.kyno(NORNELOR.Kzi.ny.kycc) = NORNELOR.Nya.no(i)
                         NORNELOR.Kzi.ny.kycc += 1
@@ -352,6 +352,23 @@ Partial Public Class FrmM_YitSgn
         End If
 
     End Sub
+    Private Function Yaita_Row(ByVal idx As Integer) As Integer
+        If NORNELOR.Nya.no(idx) <= 0 Then Return -1
+        Dim r As Integer = 0
+        For k As Integer = 0 To idx - 1
+            If NORNELOR.Nya.no(k) > 0 Then r += 1
+        Next
+        Return r
+    End Function
+    Private Function Yaita_Index(ByVal row As Integer) As Integer
+        For k As Integer = 0 To NORNELOR.Nya.count - 1
+            If NORNELOR.Nya.no(k) > 0 Then
+                If row = 0 Then Return k
+                row -= 1
+            End If
+        Next
+        Return -1
+    End Function
     '国土交通省の継手情報の鋼種のコンボをセットする
     Private Sub Set_Cmb_Kuikei(ByVal Cmb As BindingSource, ByVal Index As Integer)
         Dim i As Integer
@@ -391,7 +408,7 @@ Partial Public Class FrmM_YitSgn
     Private Sub ChkLst_gm01_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkLst_gm01.SelectedIndexChanged
         Dim jbn As Integer
 
-        jbn = CType(sender, CheckedListBox).SelectedIndex
+        jbn = Yaita_Index(CType(sender, CheckedListBox).SelectedIndex)
         ' SelectedIndex is -1 when nothing is selected, so the sketch is drawn only for a valid
         ' NORNELOR.Nya index.
         If jbn >= 0 And NORNELOR.Nya.count > jbn Then
