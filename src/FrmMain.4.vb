@@ -278,6 +278,7 @@ Partial Public Class FrmMain
                         Tab_gm(0).TabPages.Remove(Tab_P002)                ' レビュー()の非表示
                     End If
 
+                    n = 0
                     For i = 0 To Tab_gm(0).TabPages.Count - 1
                         If Tab_gm(0).TabPages.Item(i).Name = "Tab_P003" Then              ' タブページが存在する場合
                             n = 1
