@@ -150,13 +150,15 @@ Partial Public Class FrmMain
         '================================================================================
         Call Open_Cal_Flg()
         If Cal_Flg <> 0 Then
-            Call Open_Err_Flg()
-            Call Chck_Err_CPP()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Call Open_Err_Flg()
+                                            Call Chck_Err_CPP()
+                                        End Sub))
             '================================================================================
             'エラー表示
             '================================================================================
             If Err_Flg <> 99 Then
-                frmError.ShowDialog()
+                Me.Invoke(New MethodInvoker(Sub() frmError.ShowDialog(Me)))
                 Exit Sub
             End If
             '================================================================================

@@ -28,22 +28,13 @@ Public Class frmError
         Me.Controls.AddRange(New Control() {LblTitl, LblMoji, BtnHelp, BtnOK})
     End Sub
 
-    ' 計算スレッドから呼ばれた場合は UI スレッドで表示する
-    Public Shadows Function ShowDialog() As DialogResult
-        Dim main As Form = If(Application.OpenForms.Count > 0, Application.OpenForms(0), Nothing)
-        If main IsNot Nothing AndAlso main.InvokeRequired Then
-            Return CType(main.Invoke(New Func(Of DialogResult)(AddressOf ShowOnUi)), DialogResult)
+    Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+        If Visible Then
+            LblTitl.Text = ErMsgTitl
+            LblMoji.Text = Replace(ErMsgMoji, vbCr, vbCrLf)
         End If
-        LblTitl.Text = ErMsgTitl
-        LblMoji.Text = Replace(ErMsgMoji, vbCr, vbCrLf)
-        Return MyBase.ShowDialog()
-    End Function
-
-    Private Function ShowOnUi() As DialogResult
-        Using dlg As New frmError()
-            Return dlg.ShowDialog()
-        End Using
-    End Function
+        MyBase.OnVisibleChanged(e)
+    End Sub
 
     Private Sub BtnHelp_Click(sender As Object, e As EventArgs) Handles BtnHelp.Click
         Call Process.Start(HlpEXE, ErMsgPath)
