@@ -223,6 +223,7 @@ Module Include
             tai_sw = mTai.tai_sw
             tirdd_sw = mTai.tirdd_sw '耐震設計時の地震動のレベル
             tdist = mTai.tdist '地上積雪量(cm)
+            tkaku = mTai.tkaku '雪荷重　自重
             tdist_sw = mTai.tdist_sw '屋根雪荷重の採り方
             tymsu = mTai.tymsu    '載荷荷重
             ' The destination's Tz must already hold 4 initialised entries. Each element's Copy
@@ -359,6 +360,7 @@ Module Include
             mrm_nir = c_Cal.mrm_nir '根入れ率
             lnsw = c_Cal.lnsw '断面形状スイッチ0:長方形断面,1:円形断面
             dlen = c_Cal.dlen '直径
+            sw_Ghn_dn = c_Cal.sw_Ghn_dn '片柱
             hki_up = c_Cal.hki_up '-1 固定 , 0 自動計算(許容支圧力度), 1 自動計算(せん断力)
             not_tn = c_Cal.not_tn
 
@@ -572,6 +574,8 @@ Module Include
             Nt = c_Ds.Nt.Clone()
             Kh = c_Ds.Kh.Clone()
             E0 = c_Ds.E0.Clone()
+            SLsw = c_Ds.SLsw.Clone()
+            ccsw = c_Ds.ccsw.Clone()
         End Sub
     End Structure
     Public Structure NinniDatsu_Data
@@ -599,6 +603,7 @@ Module Include
         Public Sub Copy(ByVal mND As NinniDatsu_Data)
             Init(mND.count)
             count = mND.count
+            NDsw = mND.NDsw
             For i As Integer = 0 To count - 1
                 lvu = mND.lvu.Clone()
                 lvd = mND.lvd.Clone()
