@@ -138,7 +138,8 @@ Module Include_Hroks
                 Next
             End Using
         Catch ex As Exception
-
+            Call AS_MSG_BOX.AS_MSG("追加腹起こし材データを保存できません。" & ex.Message, MsgBoxStyle.Critical, "保存エラー", Nothing)
+            Return (-1)
         End Try
         Save_Add_Hroks_Data = 0
 

@@ -245,7 +245,7 @@ Module Include_NYaita
             Dim NewNya As Yaita_Data
 
             NewNya = New Yaita_Data
-            NewNya.Init(100)
+            NewNya.Init(Math.Max(NORNELOR.Nya.count, 100))
 
             For i As Integer = 0 To NORNELOR.Nya.count - 1
                 ' Only user-added rows with a material number above 0 are written.
@@ -281,7 +281,8 @@ Module Include_NYaita
                 Next
             End Using
         Catch ex As Exception
-
+            Call AS_MSG_BOX.AS_MSG("追加矢板データを保存できません。" & ex.Message, MsgBoxStyle.Critical, "保存エラー", Nothing)
+            Return (-1)
         End Try
         Return (0)
     End Function
