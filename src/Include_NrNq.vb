@@ -49,6 +49,8 @@ Module Include_NrNq
                 Nrq.n = k
             End Using
         Catch ex As Exception
+            MsgBox(FileName & " : " & ex.Message, MsgBoxStyle.Critical)
+            Return -1
         End Try
 
         Return 0
