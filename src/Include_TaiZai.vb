@@ -6,8 +6,8 @@ Module Include_TaiZai
         Public nm() As String
 
         Public Sub Init()
-            ' Room for 101 names. A longer list throws inside Read_Taizai_Data, where the error is
-            ' swallowed.
+            ' Room for 101 names. A longer list throws inside Read_Taizai_Data, where the entry is
+            ' cleared and -1 is returned.
             ReDim no(100)
             ReDim nm(100)
         End Sub
@@ -72,8 +72,8 @@ Module Include_TaiZai
                 Loop
 
                 max_c = Val(s)   '  max_c = # OF MEMBER
-                ' The count is stored before the names are read, so after a failed read it can
-                ' exceed the names filled.
+                ' The count is stored before the names are read; a failed read clears the entry
+                ' and resets it to 0.
                 NORNELOR.Tzi(sw).count = max_c
 
                 s = sr.ReadLine      ' Dammy Data
@@ -91,6 +91,9 @@ Module Include_TaiZai
             End Using
 
         Catch ex As Exception
+            NORNELOR.Tzi(sw).Init()
+            NORNELOR.Tzi(sw).count = 0
+            Return -1
         End Try
 
         Return 0
