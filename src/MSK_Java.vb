@@ -8,8 +8,8 @@ Module MSK_Java
         Save_MSK_JS(JSF)
     End Sub
     ''' <summary>
-    ''' Returns 0 whether or not the write succeeded. Exceptions are caught here and not passed on,
-    ''' so callers cannot tell that a write failed.
+    ''' Returns 0 when the write succeeded. Exceptions are passed on to the caller,
+    ''' so callers can tell that a write failed.
     ''' </summary>
     Private Function Save_MSK_JS(ByVal SaveFileName As String)
 
@@ -468,7 +468,7 @@ Module MSK_Java
 
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
         Return 0
     End Function
