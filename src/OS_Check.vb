@@ -1,5 +1,5 @@
 Module OS_Check
-    Structure OSVERSIONINFOEX
+    <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, CharSet:=System.Runtime.InteropServices.CharSet.Unicode)> Structure OSVERSIONINFOEX
         Dim dwOSVersionInfoSize As Integer
         Dim dwMajorVersion As Integer
         Dim dwMinorVersion As Integer
