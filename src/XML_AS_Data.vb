@@ -229,8 +229,8 @@ Module XML_AS_IO
     End Sub
 
     ''' <summary>
-    ''' The file is truncated on open and written in Shift-JIS. Any failure returns silently; if
-    ''' serialization fails midway the file is left partly written.
+    ''' The file is truncated on open and written in Shift-JIS. Any failure is rethrown to the caller;
+    ''' if serialization fails midway the file is left partly written.
     ''' </summary>
     Public Sub Save_XML(ByVal XML As XML_AS_Data, ByVal SaveFileName As String)
 
@@ -247,7 +247,7 @@ Module XML_AS_IO
         Catch ex As Exception
 
             SaveFileName = ""
-            Exit Sub
+            Throw
         End Try
     End Sub
 
