@@ -14,7 +14,7 @@ Module Draw_Dan
         Dim y() As Double
         Dim SW(,) As Integer
         Public Sub Init()
-            ReDim x(1024), y(1024), SW(1024, 20)
+            ReDim x(PLMAX), y(PLMAX), SW(PLMAX, 20)
         End Sub
     End Structure
 
@@ -28,7 +28,7 @@ Module Draw_Dan
         Dim ps() As Integer
         Dim pe() As Integer
         Public Sub Init()
-            ReDim tp(1024), SW(1024), ps(1024), pe(1024)
+            ReDim tp(PLMAX), SW(PLMAX), ps(PLMAX), pe(PLMAX)
         End Sub
     End Structure
 
