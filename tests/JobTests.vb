@@ -59,6 +59,9 @@ Public Class JobTests
                 Dim page As TabPage = ProgramHost.AllControls(VELRAVIA.My.MyProject.Forms.FrmM_NinDos.Tab_C005.TabPages(0)).OfType(Of TabControl)().First().TabPages(0)
                 Dim g As GARDENIA_GRID = ProgramHost.AllControls(page).OfType(Of GARDENIA_GRID)().First()
                 CType(ProgramHost.AllControls(page).First(Function(c) c.Name = "Opt_gm051"), RadioButton).Checked = True
+                ' A third row typed before 高さ取得 is blanked, as the soil has two layers.
+                ProgramHost.Edit(g, 0, 2, "-20.0")
+                ProgramHost.Edit(g, 1, 2, "-25.0")
                 CType(ProgramHost.AllControls(page).First(Function(c) c.Name = "Btn_gm0400"), Button).PerformClick()
                 ' The sea-side layers of the New design start at -7.5 and -12.0; the last row ends at 矢板下端高 -18.0.
                 Assert.Equal({"-7.500", "-12.000", "-12.000", "-18.000", ""}, {g(0, 0).Value, g(1, 0).Value, g(0, 1).Value, g(1, 1).Value, g(0, 2).Value})
@@ -87,6 +90,16 @@ Public Class JobTests
                 msk.Btn_gm0701.PerformClick()      ' <
                 Assert.Equal("永続状態", msk.Cmb_gm0700.Text)
                 Assert.Equal(first, Pixels(msk.Pic_gm0700))
+                ' The wheel zooms about the point under the pointer: the layer boundary there stays in its row.
+                Dim r As Integer = Boundary(msk.Pic_gm0700, 120, msk.Pic_gm0700.Image.Height \ 2)
+                Raise(msk.Pic_gm0700, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 120, r, 120))
+                Assert.InRange(Boundary(msk.Pic_gm0700, 120, r), r - 2, r + 2)
+                ' 拡大, a first corner and the pointer moved on, then All: the whole diagram again, with no rectangle left on it.
+                msk.Opt_gm0700.Checked = True
+                Raise(msk.Pic_gm0700, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 30, 30, 0))
+                Raise(msk.Pic_gm0700, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 90, 90, 0))
+                msk.Btn_gm0710.PerformClick()
+                Assert.Equal(first, Pixels(msk.Pic_gm0700))
                 ' A double-click on the page detaches it into its own window; closing that window docks it back.
                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(msk.Tab_P070, {EventArgs.Empty})
                 Dim w = VELRAVIA.My.MyProject.Forms.frmMSK
@@ -98,6 +111,20 @@ Public Class JobTests
                 Assert.Equal(0, CInt(msk.Tab_C007.Tag))
             End Sub)
     End Sub
+
+    Private Shared Sub Raise(ByVal c As Control, ByVal handler As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ' The row, nearest to near, where column x of the picture changes colour.
+    Private Shared Function Boundary(ByVal p As PictureBox, ByVal x As Integer, ByVal near As Integer) As Integer
+        Dim b As Bitmap = CType(p.Image, Bitmap)
+        Dim best As Integer = -1
+        For y As Integer = 1 To b.Height - 1
+            If b.GetPixel(x, y) <> b.GetPixel(x, y - 1) AndAlso (best < 0 OrElse Math.Abs(y - near) < Math.Abs(best - near)) Then best = y
+        Next
+        Return best
+    End Function
 
     Private Shared Function Pixels(ByVal p As PictureBox) As String
         Dim b As Bitmap = CType(p.Image, Bitmap)
@@ -143,6 +170,12 @@ Public Class JobTests
                 f.Tool_Bt02.PerformClick()
                 Application.DoEvents()
                 listed()
+                ' 矢板任意指定, then choosing the pile in the list shows its sketch.
+                Dim yit = VELRAVIA.My.MyProject.Forms.FrmM_YitSgn
+                yit.Opt_gm0202.PerformClick()
+                yit.Tab_C002.SelectedTab = yit.Tab_P021
+                lst.SelectedIndex = 14
+                Assert.True(yit.Pic_gm0201.Visible)
                 ProgramHost.SaveAndReopen(f, "pile", 2)
                 listed()
             End Sub)
