@@ -150,10 +150,8 @@ Partial Public Class FrmMain
         '================================================================================
         Call Open_Cal_Flg()
         If Cal_Flg <> 0 Then
-            Me.Invoke(New MethodInvoker(Sub()
-                                            Call Open_Err_Flg()
-                                            Call Chck_Err_CPP()
-                                        End Sub))
+            Call Open_Err_Flg()
+            Call Chck_Err_CPP()
             '================================================================================
             'エラー表示
             '================================================================================
