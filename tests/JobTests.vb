@@ -101,7 +101,7 @@ Public Class JobTests
                 msk.Btn_gm0710.PerformClick()
                 Assert.Equal(first, Pixels(msk.Pic_gm0700))
                 ' A double-click on the page detaches it into its own window; closing that window docks it back.
-                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(msk.Tab_P070, {EventArgs.Empty})
+                Raise(msk.Tab_P070, "OnDoubleClick", EventArgs.Empty)
                 Dim w = VELRAVIA.My.MyProject.Forms.frmMSK
                 Assert.True(w.Visible)
                 Assert.Same(w, msk.Tab_C007.Parent)
