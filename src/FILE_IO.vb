@@ -60,8 +60,9 @@ Module FILE_IO
     '-------------------------------------------------------------------------------
     Public Function File_SaveAs()
         ' Returns True when the data was written, and False when the user cancelled the dialog or
-        ' the overwrite question. The function has no declared type, so the result is an Object.
-        ' File_Save turns it into an Integer, with True becoming -1 and False 0.
+        ' the overwrite question, or when a data file could not be written. The function has no
+        ' declared type, so the result is an Object. File_Save turns it into an Integer, with True
+        ' becoming -1 and False 0.
         Dim StrFileName As String
         Dim chkans As Integer
         Dim PathFileName As String
@@ -113,7 +114,7 @@ Module FILE_IO
         If PathFileName <> "" Then
             ' FSW = 1 because PathFileName is already a full path with extension. sw = 1 puts the
             ' path at the top of the recent-file list.
-            Call File_SaveData(PathFileName, 1, 1)
+            If File_SaveData(PathFileName, 1, 1) <> 0 Then File_SaveAs = False : Exit Function
         Else
             File_SaveAs = False
             Exit Function
@@ -139,7 +140,7 @@ Module FILE_IO
             If StrFileName <> "" Then
                 ' ZIP_SW is nonzero after a new document or a .wdm file was loaded. So only the
                 ' first overwrite save of such data adds the .dmz path to the recent-file list.
-                Call File_SaveData(StrFileName, sw, ZIP_SW)
+                If File_SaveData(StrFileName, sw, ZIP_SW) <> 0 Then Return 0
                 ' Cleared so later saves of the same archive leave the recent-file list unchanged.
                 ZIP_SW = 0
                 File_Save = -1
@@ -152,14 +153,15 @@ Module FILE_IO
     '   ファイル・フォーマット・ファイル保存　NORNELOR_FPath,NORNELOR_FTITL,NORNELOR_TKTLを
     '                                                                   更新する
     '-------------------------------------------------------------------------------
-    Public Sub File_SaveData(StrFileName As String, ByVal FSW As Integer, ByVal sw As Integer)
+    Public Function File_SaveData(StrFileName As String, ByVal FSW As Integer, ByVal sw As Integer) As Integer
         ' Writes the three data files into the working folder NORNELOR_CPATH, packs that folder into
         ' StrFileName, then updates the names and the caption. FSW = 0 means StrFileName is a bare
         ' title to be joined with NORNELOR_FPath and .dmz; any other value means a full path. A nonzero
         ' sw updates the recent-file list. Here, sw = 0 makes SaveFileAs clear the dirty flag.
-        Call SaveFileAs(NORNELOR_CPATH & "WDM_Data.txt", 0)                  ' 共通部　データ出力
-        Call Save_Add_KoYit_Data(NORNELOR_CPATH & "ApYkData.KYT")            ' 任意矢板データ出力
-        Call Save_Add_Hroks_Data(NORNELOR_CPATH & "ApHsData.hos")            ' 腹起しデータ出力
+        ' Returns -1, and packs nothing, when a data file could not be written; else 0.
+        If SaveFileAs(NORNELOR_CPATH & "WDM_Data.txt", 0) <> 0 Then Return -1                 ' 共通部　データ出力
+        If Save_Add_KoYit_Data(NORNELOR_CPATH & "ApYkData.KYT") <> 0 Then Return -1           ' 任意矢板データ出力
+        If Save_Add_Hroks_Data(NORNELOR_CPATH & "ApHsData.hos") <> 0 Then Return -1           ' 腹起しデータ出力
         ' Must come before GetFilePath below, which replaces NORNELOR_FPath. For example, title Pier1
         ' with NORNELOR_FPath C:\Data\ gives C:\Data\Pier1.dmz.
         If FSW = 0 Then StrFileName = NORNELOR_FPath & StrFileName & ".dmz"
@@ -174,7 +176,8 @@ Module FILE_IO
         FrmMain.Text = frmMainName & NORNELOR_TKTL
         '
         Call Set_Write_XML(NORNELOR_FPath & NORNELOR_TKTL & ".ifmd")
-    End Sub
+        Return 0
+    End Function
     '-------------------------------------------------------------------------------
     '   データー更新チェック
     '-------------------------------------------------------------------------------

@@ -3,7 +3,7 @@ Imports VELRAVIA
 Public Class JobTests
 
     <Fact>
-    Public Sub Exit_with_an_unsaved_edit_asks_to_save_and_cancel_keeps_the_edit()
+    Public Sub Exit_with_an_unsaved_edit_asks_to_save_and_cancel_or_a_failed_save_keeps_the_edit()
         Dim f As FrmMain = ProgramHost.Main()
         ProgramHost.RunOnUi(
             Sub()
@@ -20,6 +20,26 @@ Public Class JobTests
                 Assert.Contains(ProgramHost.Shown, Function(s) s.Contains("保存確認") AndAlso s.Contains("保存しますか"))
                 Assert.Equal("-9.000", box.Text)
                 Assert.Equal(-9.0, Include.NORNELOR.khn.kt_lvl)
+                Assert.Equal(-1, FILE_IO.FState.Dirty)
+                ' Saved once, edited, then Yes to the question while the work file cannot be written: the
+                ' program says so, the design file stays as it was and the edit counts as unsaved.
+                Dim dmz As String = IO.Path.Combine(ProgramHost.ProgramDir, "kept.dmz")
+                FILE_IO.File_SaveData(dmz, 1, 0)
+                Dim saved() As Byte = IO.File.ReadAllBytes(dmz)
+                box.Text = "-8.000"
+                f.ChkNornelorData()
+                Dim wdm As String = Include.NORNELOR_CPATH & "WDM_Data.txt"
+                IO.File.Delete(wdm) : IO.Directory.CreateDirectory(wdm)
+                Try
+                    ProgramHost.Answers.Enqueue("Yes")
+                    answer = FILE_IO.SaveCheck()
+                Finally
+                    ProgramHost.Answers.Clear()
+                    IO.Directory.Delete(wdm)
+                End Try
+                Assert.Equal(1, answer)
+                Assert.Contains(ProgramHost.Shown, Function(s) s.Contains("データを保存できません"))
+                Assert.Equal(saved, IO.File.ReadAllBytes(dmz))
                 Assert.Equal(-1, FILE_IO.FState.Dirty)
             End Sub)
     End Sub
