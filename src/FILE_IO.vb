@@ -377,8 +377,8 @@ Module FILE_IO
         ' Reads the fixed-width text layout written by SaveFileAs into NORNELOR. Numeric fields are 11
         ' characters wide, taken with Mid at columns 1, 12, 23 and so on, and converted with Val,
         ' which gives 0 for a blank field. Lines starting with $ are headers that are read and
-        ' discarded. Any exception is caught and ignored: fields read so far stay set, Dirty is
-        ' left as it was, and the result is still 0.
+        ' discarded. Any exception is caught and shown in a message: fields read so far stay set,
+        ' Dirty is left as it was, and the result is still 0.
         Dim i, j, k, m, n As Integer
         Dim s_wk As String
         Dim i_wk As Integer
@@ -1132,7 +1132,7 @@ Module FILE_IO
             ' dirty flag as it was.
             FState.Dirty = 0
         Catch e As Exception
-
+            Call AS_MSG("データを読み込めません。" & e.Message, MsgBoxStyle.Critical, "読み込みエラー", Nothing)
         End Try
 
         ' Always 0, so callers cannot tell from the result whether the file was read.

@@ -66,7 +66,7 @@ Public Class InputTests
     End Sub
 
     <Fact>
-    Public Sub Opening_a_design_shows_its_values_whatever_box_held_the_cursor()
+    Public Sub Opening_a_design_shows_its_values_whatever_box_held_the_cursor_and_says_when_it_cannot_read_one()
         Dim f As FrmMain = ProgramHost.Main()
         Dim dmz As String = Path.Combine(ProgramHost.ProgramDir, "quay1.dmz")
         ProgramHost.RunOnUi(Sub()
@@ -86,6 +86,16 @@ Public Class InputTests
                                 Assert.Equal(-7.5, Include.NORNELOR.khn.kt_lvl)
                                 ' The caption names the file, not its folder.
                                 Assert.Equal(Include.frmMainName & "quay1", f.Text)
+                                ' A design file that has lost its data part: the program says it could not read it.
+                                Dim work As String = Path.Combine(ProgramHost.ProgramDir, "lost") & Path.DirectorySeparatorChar
+                                Directory.CreateDirectory(work)
+                                File.Copy(Include.NORNELOR_CPATH & "ApYkData.KYT", work & "ApYkData.KYT")
+                                File.Copy(Include.NORNELOR_CPATH & "ApHsData.hos", work & "ApHsData.hos")
+                                Dim lost As String = Path.Combine(ProgramHost.ProgramDir, "lost.dmz")
+                                FILE_IO_SUB.File_to_Zip("", work, lost)
+                                ProgramHost.Shown.Clear()
+                                f.Set_FileOpen_Form(FILE_IO.File_Open(1, lost))
+                                Assert.Contains(ProgramHost.Shown, Function(s) s.Contains("データを読み込めません"))
                             End Sub)
     End Sub
 
