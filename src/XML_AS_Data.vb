@@ -253,8 +253,8 @@ Module XML_AS_IO
 
     ''' <summary>
     ''' XML is replaced only after Deserialize succeeds; on any failure the caller's object stays as
-    ''' it was and no error is raised. Arrays absent from the file come back as Nothing, and array
-    ''' lengths follow the element count in the file, not the Init sizes.
+    ''' it was and the error is rethrown to the caller. Arrays absent from the file come back as
+    ''' Nothing, and array lengths follow the element count in the file, not the Init sizes.
     ''' </summary>
     Public Sub Open_XML(ByRef XML As XML_AS_Data, ByVal OpenFileName As String)
 
@@ -265,7 +265,7 @@ Module XML_AS_IO
             Using sr As New System.IO.StreamReader(OpenFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
 
                 Dim settings As New XmlReaderSettings()
-                ' A DOCTYPE makes the reader throw, which ends in the Catch below with XML
+                ' A DOCTYPE makes the reader throw, which the Catch below rethrows with XML
                 ' unchanged.
                 settings.DtdProcessing = DtdProcessing.Prohibit
                 settings.XmlResolver = Nothing
@@ -281,7 +281,7 @@ Module XML_AS_IO
         Catch ex As Exception
 
             OpenFileName = ""
-            Exit Sub
+            Throw
         End Try
     End Sub
 
